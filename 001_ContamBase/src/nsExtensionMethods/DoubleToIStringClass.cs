@@ -1,0 +1,15 @@
+namespace ContamBase.nsExtensionMethods
+{
+    public static class DoubleToIStringClass
+    {
+        /// <summary>
+        /// Invariant culture keeps "." as the decimal separator on every machine, so 1.5 never
+        /// becomes "1,5".
+        /// </summary>
+        public static string ToIGtring(this double value, string format)
+        {
+            return value.ToString(format, System.Globalization.CultureInfo.InvariantCulture);
+        }
+
+    }
+}
