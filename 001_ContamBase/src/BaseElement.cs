@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Generic;
 
 namespace ContamBase
 {
@@ -67,6 +68,57 @@ namespace ContamBase
             /// </summary>
             ISpecies CreateNew(); // Create a new Copy of this object
             nsUnits.UnitTypes GetConcUnitType();
+        }
+
+        /// <summary>
+        /// The name, description and group every element carries. Elements order by name, as
+        /// BaseElementComparer orders names.
+        /// </summary>
+        public abstract class BaseElement
+        {
+            private static readonly IComparer<string> nameComparer = new BaseElementComparer();
+            private readonly ElementGroup group;
+
+            protected BaseElement(ElementGroup Group)
+            {
+                this.group = Group;
+                this.Name = "";
+                this.Description = "";
+            }
+
+            protected BaseElement(ElementGroup Group, string Name, string Description)
+                : this(Group)
+            {
+                this.Name = Name;
+                this.Description = Description;
+            }
+
+            public string Name { get; set; }
+
+            public string Description { get; set; }
+
+            /// <summary>
+            /// The key of the element in a SortedElementList, made from the current name.
+            /// </summary>
+            public ElementName NameElement
+            {
+                get { return new ElementName(Name); }
+            }
+
+            public ElementGroup Group
+            {
+                get { return group; }
+            }
+
+            public int CompareTo(IBaseElement other)
+            {
+                return CompareNames(Name, other.Name);
+            }
+
+            public static int CompareNames(string a, string b)
+            {
+                return nameComparer.Compare(a, b);
+            }
         }
     }
 }

@@ -206,8 +206,9 @@ namespace ContamBase
                                 deltatime += 86400 * (after.date - 1 - before.date);
                             }
                             float m = (after.conc - before.conc) / deltatime;
-                            float b = -(m * before.time - before.conc);
-                            float y = m * dp.time + b;
+                            // The time from before to the new point is counted the same way.
+                            int dt = dp.date == before.date ? dp.time - before.time : 86400 - before.time + dp.time + 86400 * (dp.date - 1 - before.date);
+                            float y = before.conc + m * dt;
                             // Interpolated concentrations are clamped at zero.
                             if (y < 0)
                                 y = 0;
@@ -243,9 +244,12 @@ namespace ContamBase
             return this.datapoints.Values[index];
         }
 
+        /// <summary>
+        /// Finds the point at the same date and time, whichever object holds it.
+        /// </summary>
         public int IndexOfDataPoint(clsCtmFileDataPoint dpt)
         {
-            return this.datapoints.IndexOfKey(dpt);
+            return this.datapoints.Values.ToList().FindIndex(p => p.date == dpt.date && p.time == dpt.time);
         }
     }
 

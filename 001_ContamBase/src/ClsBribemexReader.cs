@@ -90,7 +90,7 @@ namespace ContamBase
 
         public bool EOF()
         {
-            return (this.cSrRead.BaseStream.Position >= this.cSrRead.BaseStream.Length);
+            return this.cSrRead.EndOfStream;
         }
 
         public char ReadCharacter()

@@ -19,7 +19,12 @@ namespace ContamBase
                                         Power_Law, 
                                         Peak,
                                         Super,
-                                        Deposition_Velocity_Resuspension}
+                                        Deposition_Velocity_Resuspension,
+                                        // ContamLink's names for the same values
+                                        BoundaryLayer = Boundary_Layer_Diffusion_Controlled, Burst = Burst_Source, Constant = Constant_Coefficient,
+                                        Cutoff = Cutoff_Concentration, DecayingEmissions = Decaying_Source, PressureDriven = Pressure_Driven,
+                                        DepositionVelocity = Deposition_Velocity, DepositionRate = Deposition_Rate, NrccPowerLaw = Power_Law,
+                                        NrccPeak = Peak, Super_Source = Super, DepositionVelocityResuspension = Deposition_Velocity_Resuspension}
 
             /// <summary>
             /// A source or sink element that reports its model type and names. All three are

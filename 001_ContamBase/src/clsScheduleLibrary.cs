@@ -145,7 +145,7 @@ namespace ContamBase
 				for (j = 0; j < d.ScheduleDataPoints.Count; j++)
 				{
 					ScheduleDataPoint dp = d.ScheduleDataPoints.Values[j];
-					SWriter.WriteLine(" {0} {1}", dp.Time, dp.Value.ToIG6String());
+					SWriter.WriteLine(" {0} {1}", nsTime.TimeUtilities.IntTimeToStringTime(dp.Time), dp.Value.ToIG6String());
 				}
 			}
 			SWriter.WriteLine("{0}", -999);

@@ -89,8 +89,8 @@ namespace ContamBase.nsElements
         }
 
         /// <summary>
-        /// The new schedule already holds the default 0 and 86400 points. Copying the source points
-        /// onto those keys depends on how SortedElementList.Add handles a duplicate key.
+        /// The default 0 and 86400 points of the new schedule are cleared, so the source's own
+        /// points at those times are copied.
         /// </summary>
         public DaySchedule CopySchedule()
         {
@@ -99,6 +99,7 @@ namespace ContamBase.nsElements
             ds.Name = this.Name;
             ds.ShapeIndicator = this.ShapeIndicator;
             ds.ucnv = this.ucnv;
+            ds.ScheduleDataPoints.Clear();
 
             ScheduleDataPoint dpt;
             foreach (ScheduleDataPoint sdp in this.ScheduleDataPoints)

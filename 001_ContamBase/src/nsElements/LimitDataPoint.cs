@@ -1,8 +1,12 @@
+using System;
 using ContamBase.nsTime;
 
 namespace ContamBase.nsElements
 {
-	public class LimitDataPoint
+	/// <summary>
+	/// Points sort by duration.
+	/// </summary>
+	public class LimitDataPoint : IComparable<LimitDataPoint>
 	{
 		
 		public int Duration;
@@ -15,6 +19,11 @@ namespace ContamBase.nsElements
 			this.Concentration = Concentration;
 		}
 		
+		int IComparable<LimitDataPoint>.CompareTo(LimitDataPoint other)
+		{
+			return Duration.CompareTo(other.Duration);
+		}
+
 		public override string ToString()
 		{
 			return this.Duration.ToString() + ", " + this.Concentration;

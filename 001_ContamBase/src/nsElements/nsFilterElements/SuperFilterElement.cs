@@ -42,7 +42,7 @@ namespace ContamBase.nsElements.nsFilterElements
                 {
                     case TypedFilterElement.FilterElementType.Constant_Efficiency:
                         ConstantEffFilterElement ConstEff = (ConstantEffFilterElement)cfe;
-                        NewFilterElement = ConstEff.Copy();
+                        NewFilterElement = (TypedFilterElement)ConstEff.Copy();
                         break;
                     case TypedFilterElement.FilterElementType.Simple_Gaseous:
                         GaseousFilterElement Gaseous = (GaseousFilterElement)cfe;
