@@ -13,8 +13,8 @@ using Xunit;
 /// </summary>
 static class TestFiles
 {
-    public static clsBribemexReader Reader(string text) =>
-        new clsBribemexReader(new StreamReader(new MemoryStream(Encoding.ASCII.GetBytes(text))), false);
+    public static clsBribemexReader Reader(string text, bool endOfFileStar = false) =>
+        new clsBribemexReader(new StreamReader(new MemoryStream(Encoding.ASCII.GetBytes(text))), endOfFileStar);
 
     public static string Temp(string extension, string text = null)
     {

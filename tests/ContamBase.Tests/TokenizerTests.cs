@@ -1,18 +1,13 @@
 using System;
-using System.IO;
-using System.Text;
 using ContamBase;
 using Xunit;
 
 public class TokenizerTests
 {
-    static clsBribemexReader Reader(string text, bool endOfFileStar = false) =>
-        new clsBribemexReader(new StreamReader(new MemoryStream(Encoding.ASCII.GetBytes(text))), endOfFileStar);
-
     [Fact]
     public void ReadsWordsLinesAndNumbersFromContamText()
     {
-        var r = Reader("WeatherFile ContamW 2.0 ! comment\r\nfirst line text\n! skipped\n2.5e1,  -7 12\n3 *\n");
+        var r = TestFiles.Reader("WeatherFile ContamW 2.0 ! comment\r\nfirst line text\n! skipped\n2.5e1,  -7 12\n3 *\n");
         Assert.Equal("WeatherFile", r.ReadString(clsBribemexReader.ReadTypes.nextword));
         Assert.Equal("ContamW 2.0 ! comment", r.ReadString(clsBribemexReader.ReadTypes.restofthisline));
         Assert.Equal("first line text", r.ReadString(clsBribemexReader.ReadTypes.allofnextline));
@@ -26,18 +21,18 @@ public class TokenizerTests
     [Fact]
     public void StarEndsInputAndSkipSectionStopsAfterEndLines()
     {
-        var r = Reader("1 * 2\n");
-        var star = Reader("a\n-999\nb\n-999\nlast\n");
+        var r = TestFiles.Reader("1 * 2\n");
+        var star = TestFiles.Reader("a\n-999\nb\n-999\nlast\n");
         Assert.Equal(1, r.ReadShort(clsBribemexReader.ReadTypes.nextword, "n", ""));
         star.SkipSection(2);
         Assert.Equal("last", star.ReadLine());
-        Assert.Null(Reader("* 2", true).ReadString(clsBribemexReader.ReadTypes.nextword));
+        Assert.Null(TestFiles.Reader("* 2", true).ReadString(clsBribemexReader.ReadTypes.nextword));
     }
 
     [Fact]
     public void BadNumberThrowsNamingTheField()
     {
-        var r = Reader("abc");
+        var r = TestFiles.Reader("abc");
         var e = Assert.Throws<Exception>(() => r.ReadDouble(clsBribemexReader.ReadTypes.nextword, "density", "species X"));
         Assert.Contains("density of species X but [abc]", e.Message);
     }
