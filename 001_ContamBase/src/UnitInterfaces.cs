@@ -5,7 +5,7 @@ namespace ContamBase
         /// <summary>
         /// Values start at 1, so default(UnitDirection) is 0 and names no direction.
         /// </summary>
-        public enum UnitDirection { base_to_non_base = 1, non_base_to_base = 2 }
+        public enum UnitDirection { base_to_non_base = 1, non_base_to_base = 2, SItoIP = base_to_non_base, Internal = non_base_to_base }
         /// <summary>
         /// The explicit values run 0 to 30 with no gaps. Renumbering one breaks any stored unit
         /// type.
@@ -42,7 +42,13 @@ namespace ContamBase
             Energy = 27,
             HeatGains = 28,
             FlowPerArea = 29,
+            ConcentrationMP = Concentration_MP, ConcentrationMDP = Concentration_MDP, ConcentrationMD = Concentration_MD, ConcentrationM = Concentration_M, ConcentrationP = Concentration_P, ConcentrationN = Concentration_N,
             DepFlow = 30
         }
+
+        /// <summary>
+        /// Unit indexes that the code names: mgh is "mg/h" in UnitStrings.ConSS.
+        /// </summary>
+        public enum enumUnitStandard { mgh = 29 }
     }
 }

@@ -18,7 +18,7 @@ Public Class DataPopup
     ''' AssociatedWindow must be a WPF Window. Init reads its brushes and subscribes to its
     ''' LocationChanged event.
     ''' </summary>
-    Public Sub Open(AssociatedWindow As Object, ItemList As System.Collections.ObjectModel.ObservableCollection(Of KeyValuePair(Of String, String))) Implements ContamBase.nsView.IPopupView.Open
+    Public Sub Open(AssociatedWindow As Object, ItemList As System.Collections.ObjectModel.ObservableCollection(Of KeyValuePair(Of String, String))) Implements IPopupView.Open
         Me.AssociatedWindow = AssociatedWindow
         Init(ItemList)
     End Sub
@@ -111,7 +111,7 @@ Public Class DataPopup
     ''' <summary>
     ''' Detaches from the window so a closed popup is no longer repositioned when the window moves.
     ''' </summary>
-    Public Sub Close() Implements ContamBase.nsView.IPopupView.Close
+    Public Sub Close() Implements IPopupView.Close
         itemPopup.IsOpen = False
         Dim win As Window = AssociatedWindow
         RemoveHandler win.LocationChanged, AddressOf Window_LocationChanged

@@ -11,5 +11,13 @@ namespace ContamBase.nsExtensionMethods
             return value.ToString(format, System.Globalization.CultureInfo.InvariantCulture);
         }
 
+        /// <summary>
+        /// Six significant digits, as SingleToIG6StringClass writes floats.
+        /// </summary>
+        public static string ToIG6String(this double value)
+        {
+            return value.ToIGtring("g6");
+        }
+
     }
 }

@@ -4,6 +4,21 @@ using System.Linq;
 namespace ContamBase.nsUnits
 {
     /// <summary>
+    /// The deposition-flow units; base_X converts X back to the base unit, 32 above it.
+    /// </summary>
+    public enum DepFlowConv
+    {
+        kg_hr, lb_hr, g_hr, mg_hr, ug_hr, ng_hr, mg3_hr, ml3_hr, ul3_hr, nl3_hr,
+        kg_min, lb_min, g_min, mg_min, ug_min, ng_min, mg3_min, ml3_min, ul3_min, nl3_min,
+        kg_sec, lb_sec, g_sec, mg_sec, ug_sec, ng_sec, mg3_sec, ml3_sec, ul3_sec, nl3_sec,
+        particles_hr, particles_min, particles_sec,
+        base_lb_hr, base_g_hr, base_mg_hr, base_ug_hr, base_ng_hr, base_mg3_hr, base_ml3_hr, base_ul3_hr, base_nl3_hr,
+        base_kg_min, base_lb_min, base_g_min, base_mg_min, base_ug_min, base_ng_min, base_mg3_min, base_ml3_min, base_ul3_min, base_nl3_min,
+        base_kg_sec, base_lb_sec, base_g_sec, base_mg_sec, base_ug_sec, base_ng_sec, base_mg3_sec, base_ml3_sec, base_ul3_sec, base_nl3_sec,
+        base_p_hr, base_p_min, base_p_sec
+    }
+
+    /// <summary>
     /// Converts deposition-flow values between kg/hr, the base unit, and the other display units,
     /// through a single switch over the unit code.
     /// </summary>

@@ -4,6 +4,11 @@ using System.Linq;
 namespace ContamBase.nsUnits
 {
     /// <summary>
+    /// The Mass2 units; base_X converts X back to kg, 3 above it.
+    /// </summary>
+    public enum MassConv { kg, lb, g, particles, base_lb, base_g, base_p }
+
+    /// <summary>
     /// Converts mass values between kg, the base unit, and lb, g and particle counts.
     /// </summary>
     public class Mass2Converter : SpeciesUnitConverterBase

@@ -19,18 +19,18 @@ namespace ContamBase.nsUnits
                 case 2:                     // hr->s
                     return Value * 3600;
                 case 3:                     // day->s
-                    return Value * 24;
+                    return Value * 86400;
                 case 4:                     // year->s
-                    return Value * 365.2422;
+                    return Value * 86400 * 365.2422;
 
                 case 5:                     // s->min
                     return Value / 60;
                 case 6:                     // s->hr
                     return Value / 3600;
                 case 7:                     // s->day
-                    return Value / 24;
+                    return Value / 86400;
                 case 8:                     // s->year
-                    return Value / 365.2422;
+                    return Value / (86400 * 365.2422);
                 default:                    // Should never get here
                     break;
             }

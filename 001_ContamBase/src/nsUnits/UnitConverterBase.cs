@@ -3,6 +3,48 @@ using System;
 namespace ContamBase.nsUnits
 {
     /// <summary>
+    /// The base of the unit converters. Each converter's UnitConvert turns a value in the base
+    /// unit into the display unit at an index of its UnitStrings list, or back.
+    /// </summary>
+    public class UnitConverterBase
+    {
+        public delegate double UnitConverterFunction(double Value, short Cnvrt, UnitDirection Direction);
+
+        /// <summary>
+        /// milli, 1E-3
+        /// </summary>
+        protected const double m = 1E-3;
+        /// <summary>
+        /// The density of air at 20 °C, in kg/m³.
+        /// </summary>
+        protected const double rho20 = 1.204;
+
+        /// <summary>
+        /// Multiplies a base value by the factor of its display unit, or divides a display value
+        /// by it.
+        /// </summary>
+        protected static double Scale(double Value, double Factor, UnitDirection Direction)
+        {
+            return Direction == UnitDirection.non_base_to_base ? Value / Factor : Value * Factor;
+        }
+    }
+
+    /// <summary>
+    /// The base of the converters whose units depend on the species.
+    /// </summary>
+    public class SpeciesUnitConverterBase : UnitConverterBase
+    {
+        /// <summary>
+        /// The molar volume of a gas at 20 °C and 101325 Pa, in m³/kmol.
+        /// </summary>
+        protected const double vol20 = 24.04;
+        /// <summary>
+        /// Avogadro's number, per mol.
+        /// </summary>
+        protected const double Av = 6.023E23;
+    }
+
+    /// <summary>
     /// A Temperature unit converter
     /// </summary>
     public class TemperatureConverter : UnitConverterBase

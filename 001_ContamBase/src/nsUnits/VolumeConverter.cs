@@ -35,17 +35,17 @@ namespace ContamBase.nsUnits
                 case 7:
                     return Value / 35.3146667;
                 case 8:
-                    return Value * Math.Pow(m, -2);
+                    return Value * Math.Pow(m, 2);
 
                 case 9:
                     return Value / 61023.7440576;
                 case 10:
-                    return Value * Math.Pow(m, -3);
+                    return Value * Math.Pow(m, 3);
 
                 case 11:
                     return Value * m;
                 case 12:
-                    return Value * Math.Pow(m, -6);
+                    return Value * Math.Pow(m, 6);
                 default:                    // Should never get here
                     break;
             }

@@ -1,6 +1,5 @@
 using System;
 using System.ComponentModel;
-using System.Windows;
 using System.Collections.ObjectModel;
 using System.Windows.Data;
 

@@ -1,0 +1,41 @@
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+using ContamBase.nsElements;
+using ContamBase.nsElements.nsSourceSinkElements;
+using ContamBase.nsViewModel;
+using Xunit;
+
+public class ViewModelTests
+{
+    [Fact]
+    public void SourceViewModelStoresTypedValuesInBaseUnits()
+    {
+        var co = new Species { Name = "CO", MolecularWeight = 28.01f };
+        var source = new Constant_Source(co) { Name = "stove", GenerationRateUnits = 29 };
+        var siblings = new ObservableCollection<IBaseElement> { new Constant_Source(co) { Name = "heater" } };
+        var vm = new ConstantSourceViewModel(source, siblings, new ObservableCollection<ISpecies> { co });
+        IDataErrorInfo errors = vm;
+
+        vm.GenerationRateString = "3600";
+        Assert.Null(errors["GenerationRateString"]);
+        Assert.Equal(1e-6f, source.GenerationRate);
+        Assert.True(vm.IsValid());
+
+        vm.GenerationRateString = "many";
+        Assert.Equal("The value given is not a valid number.", errors["GenerationRateString"]);
+        vm.GenerationRateString = "-1";
+        Assert.Equal("Generation rate must be greater than or equal to zero.", errors["GenerationRateString"]);
+        Assert.False(vm.IsValid());
+        vm.GenerationRateString = "1";
+        Assert.Null(errors["GenerationRateString"]);
+
+        vm.Name = "heater";
+        Assert.False(vm.IsValid());
+        Assert.Equal("The name heater is already used.", vm.GetErrorMessage());
+        vm.Name = "";
+        Assert.Equal("A name must be given.", errors["Name"]);
+        vm.Name = "stove";
+        Assert.True(vm.IsValid());
+        Assert.Null(vm.GetErrorMessage());
+    }
+}
