@@ -30,7 +30,7 @@ namespace ContamBase
             /// A source or sink element that reports its model type and names. All three are
             /// read-only here.
             /// </summary>
-            public interface ITyped_Source : IBaseElement
+            public interface ITyped_Source : IBaseElement, System.IComparable<ITyped_Source>
             {
                 enumSourceType Source_Type
                 {

@@ -31,6 +31,11 @@ namespace ContamBase.nsElements.nsSourceSinkElements
         {
             get { return modelNames[(int)source_type]; }
         }
+
+        public int CompareTo(ITyped_Source other)
+        {
+            return CompareNames(Name, other.Name);
+        }
     }
 
     /// <summary>
