@@ -617,13 +617,13 @@ Public Class PartCoefDB
         Dim lstChems As New List(Of ContamResult)
 
         comSelectCommand.CommandText = SimpleSearch & CStr(intID)
-        ' The mapping sends both selected columns into the scratch table. Chemical Name there
+        ' The mapping sends both selected columns into the scratch table. Chemical_Name there
         ' holds text for the length of this call.
         daPCDB.TableMappings.AddRange( _
             New System.Data.Common.DataTableMapping() { _
                 New System.Data.Common.DataTableMapping("Table", "Partition Coefficient1", New System.Data.Common.DataColumnMapping() { _
                     New System.Data.Common.DataColumnMapping("Partition Coefficient ID", "Partition Coefficient ID"), _
-                         New System.Data.Common.DataColumnMapping("Chemical Name", "Chemical Name")})})
+                         New System.Data.Common.DataColumnMapping("Chemical Name", "Chemical_Name")})})
 
         daPCDB.Fill(dsPCDB)
 

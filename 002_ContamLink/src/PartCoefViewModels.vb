@@ -48,7 +48,7 @@ Public Class PartCoefMaterialTypeViewModel
                     ' resolve to a row, because its fields are read directly.
                     For Each Material As Integer In PartCoefDB.SearchMaterialList
                         Dim MaterialRow As Partition_CoefficientsDataSet.MaterialRow = PartCoefDB.GetMaterialByID(Material)
-                        If MaterialRow.Material_ID = MaterialTypeID Then children_.Add(New PartCoefMaterialViewModel(MaterialRow.Material_ID, MaterialRow.Material_Name, PartCoefDB, True))
+                        If MaterialRow.Material_Type = MaterialTypeID Then children_.Add(New PartCoefMaterialViewModel(MaterialRow.Material_ID, MaterialRow.Material_Name, PartCoefDB, True))
                     Next
                 Else
                     ' In full mode, every material PartCoefDB returns for this type is listed, in
