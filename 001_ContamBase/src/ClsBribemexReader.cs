@@ -53,7 +53,14 @@ namespace ContamBase
             /// <summary>
             /// Discards the current line, then returns the next line that does not start with '!'.
             /// </summary>
-            allofnextline=3
+            allofnextline=3,
+
+
+            /// <summary>
+            /// Returns what is left of the current line, or the next line when the reader is at a
+            /// line start; blanks don't end it, so a path with spaces comes back whole.
+            /// </summary>
+            NonBlank=4
 
         }
 
@@ -140,6 +147,12 @@ namespace ContamBase
             {
                 this.bolNewLine = true;
                 return "";
+            }
+            if (Flag == ReadTypes.NonBlank)
+            {
+                NextLine(intMaxLength, Word);
+                this.bolNewLine = true;
+                return Word.ToString(0, Math.Min(Word.Length, intMaxLength));
             }
             // Only the non-nextword flags consume the rest of the current line here, and they skip
             // it when already at a line start.
@@ -364,7 +377,7 @@ namespace ContamBase
             return (flt);
         }
 
-        public string ReadString(ReadTypes Flag)
+        public string ReadString(ReadTypes Flag = ReadTypes.nextword)
         {
             return (this.NextWord(Flag, 512));
         }

@@ -559,7 +559,6 @@ Public Class ContamLinkWindowViewModel
             Case GetType(PartDepTestFacViewModel)
                 Dim mynode As PartDepTestFacViewModel = CType(Node, PartDepTestFacViewModel)
                 BrowseDetailList = myPdDB.TestFacilityObject(mynode.TestFacID)
-                CreateBrowseSourceEnabled = True
             Case GetType(MIBENIXCategoryViewModel)
                 Exit Sub
             Case GetType(MIBENIXDivisionViewModel)
@@ -605,9 +604,6 @@ Public Class ContamLinkWindowViewModel
             Case GetType(PartCoefTestCondViewModel)
                 Dim mynode As PartCoefTestCondViewModel = CType(Node, PartCoefTestCondViewModel)
                 BrowseDetailList = myPcDB.TestCondObject(mynode.TestCondID)
-                If mynode.Children.Count > 1 Then
-                    CreateBrowseSuperEnabled = True
-                End If
             Case GetType(PartCoefTestFacilityViewModel)
                 Dim mynode As PartCoefTestFacilityViewModel = CType(Node, PartCoefTestFacilityViewModel)
                 BrowseDetailList = myPcDB.TestFacilityObject(mynode.TestFacilityID)
@@ -675,7 +671,6 @@ Public Class ContamLinkWindowViewModel
             Case GetType(PartDepTestFacViewModel)
                 Dim mynode As PartDepTestFacViewModel = CType(Node, PartDepTestFacViewModel)
                 SearchDetailList = myPdDB.TestFacilityObject(mynode.TestFacID)
-                CreateSearchSourceEnabled = True
             Case GetType(MIBENIXCategoryViewModel)
                 Exit Sub
             Case GetType(MIBENIXDivisionViewModel)
@@ -719,9 +714,6 @@ Public Class ContamLinkWindowViewModel
             Case GetType(PartCoefTestCondViewModel)
                 Dim mynode As PartCoefTestCondViewModel = CType(Node, PartCoefTestCondViewModel)
                 SearchDetailList = myPcDB.TestCondObject(mynode.TestCondID)
-                If mynode.Children.Count > 1 Then
-                    CreateSearchSuperEnabled = True
-                End If
             Case GetType(PartCoefTestFacilityViewModel)
                 Dim mynode As PartCoefTestFacilityViewModel = CType(Node, PartCoefTestFacilityViewModel)
                 SearchDetailList = myPcDB.TestFacilityObject(mynode.TestFacilityID)
@@ -938,12 +930,13 @@ Public Class ContamLinkWindowViewModel
 
     Public Sub SaveLibraryAs(ByVal Filename As String)
         ContamLibrary.library_save(Filename)
+        LibraryFilepath = Filename
     End Sub
 
 
     Public Sub SaveLibrary()
-        ' Writes to LibraryFilepath, which OpenLibrary sets after a successful read and NewLibrary
-        ' sets to empty.
+        ' Writes to LibraryFilepath, which OpenLibrary and SaveLibraryAs set and NewLibrary sets to
+        ' empty.
         ContamLibrary.library_save(LibraryFilepath)
     End Sub
 #End Region

@@ -598,12 +598,12 @@ Public Class clsWizard
                 Dim part As Particle_DepositionDataSet.Deposition_ParameterRow = ContamLinkWindowViewModel.myPdDB.GetPartDepByID(intID)
                 objData = ContamLinkWindowViewModel.myPdDB.PartDepObject(intID)
                 If Not part.Is_DepositionRate__1_h_Null Then
-                    If part._DepositionRate__1_h_ > 0 Then defineString = "rate"
+                    If part._DepositionRate__1_h_ > 0 Then defineString = "deposition rate"
                 End If
                 ' This is checked after the rate, so when both values are positive "velocity"
                 ' overwrites "rate".
                 If Not part.Is_DepositionVelocity__m_h_Null Then
-                    If part._DepositionVelocity__m_h_ > 0 Then defineString = "velocity"
+                    If part._DepositionVelocity__m_h_ > 0 Then defineString = "deposition velocity"
                 End If
         End Select
 
@@ -817,7 +817,8 @@ Public Class clsWizard
                 currSource = New ContamBase.nsElements.nsSourceSinkElements.Deposition_Velocity_Source(selectedSpecies)
                 Dim singleElement As ContamBase.nsElements.nsSourceSinkElements.Deposition_Velocity_Source = currSource
                 singleElement.u_DepVel = 4
-                singleElement.DepositionVelocity = C0
+                ' The database velocity is per hour, the stored one per second.
+                singleElement.DepositionVelocity = C0 / 3600
 
                 Dim defineDVS As ContamBase.nsView.IViewVB = ContamLinkWindowViewModel.ViewService.GetView("EditDVS")
                 Dim modelDVS As New ContamBase.nsViewModel.DepositionVelocitySourceViewModel(singleElement, sourceList, ContamLinkWindowViewModel.ContamLibrary.SpeciesList.Values)

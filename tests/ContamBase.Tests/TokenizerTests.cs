@@ -30,6 +30,17 @@ public class TokenizerTests
     }
 
     [Fact]
+    public void NonBlankReadsTheRestOfALineOrTheNextLineWhole()
+    {
+        var r = TestFiles.Reader("CONATMLink Configfile 1.0\nC:\\My Data\\epa.mdb\n\nD:\\css.mdb\n");
+        Assert.Equal("CONATMLink", r.ReadString());
+        Assert.Equal("Configfile 1.0", r.ReadString(clsBribemexReader.ReadTypes.NonBlank));
+        Assert.Equal("C:\\My Data\\epa.mdb", r.ReadString(clsBribemexReader.ReadTypes.NonBlank));
+        Assert.Equal("", r.ReadString(clsBribemexReader.ReadTypes.NonBlank));
+        Assert.Equal("D:\\css.mdb", r.ReadString(clsBribemexReader.ReadTypes.NonBlank));
+    }
+
+    [Fact]
     public void BadNumberThrowsNamingTheField()
     {
         var r = TestFiles.Reader("abc");

@@ -2,7 +2,7 @@ Imports Xunit
 
 Public Class EpaDBTests
 
-    Const Rows As String = "
+    Friend Const Rows As String = "
 INSERT INTO Category VALUES ('Flooring', 1), ('Paints', 2);
 INSERT INTO Types VALUES (1, 'Carpet', 10), (2, 'Latex paint', 20);
 INSERT INTO Material VALUES (100, 'Nylon carpet', 'new', '314110', 10), (200, 'Flat latex', NULL, '325510', 20);

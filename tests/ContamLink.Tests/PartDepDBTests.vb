@@ -2,7 +2,7 @@ Imports Xunit
 
 Public Class PartDepDBTests
 
-    Const Rows As String = "
+    Friend Const Rows As String = "
 INSERT INTO Reference (ReferenceID, Authors, [Publication Year], [Reference Title]) VALUES ('R1', 'Lai', '2000', 'Chamber deposition'), ('R2', 'Thatcher', '2002', 'House deposition');
 INSERT INTO [Test Facility] (TestFacilityID, ReferenceID, TestFacilityType, [Area/Volume Ratio (1/m)], [Mixing Mechanism]) VALUES ('Chamber A', 'R1', 'chamber', 2.5, 'fan'), ('House B', 'R2', 'house', 1.8, 'none');
 INSERT INTO [Test Conditions] (TestCondID, TestFacilityID, [Temperature ( C)], GenerationMethod) VALUES ('A-1', 'Chamber A', 23, 'nebulizer'), ('B-1', 'House B', 21, 'cooking');
