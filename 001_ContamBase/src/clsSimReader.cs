@@ -385,7 +385,7 @@ namespace ContamBase
             {
                 clsProject.MessagePasser.RaiseError((int)ContamMessagePasser.Commands.warning,
                     "There is no sim file present for this project. Make sure it is in the same directory as the project file");
-                SimFileName = "";
+                SimFileName = null;
                 return false;
             }
 
@@ -421,7 +421,7 @@ namespace ContamBase
                 clsProject.MessagePasser.RaiseError((int)ContamMessagePasser.Commands.error,
                     "The number of elements in this sim file do not match the project file so this sim file cannot be used.");
                 SimReader.Close();
-                SimFileName = "";
+                SimFileName = null;
                 return false;
             }
 
@@ -430,7 +430,7 @@ namespace ContamBase
             {
                 clsProject.MessagePasser.RaiseError((int)ContamMessagePasser.Commands.error, "Could not read/process the sim file. Rerun the simulation.");
                 SimReader.Close();
-                SimFileName = "";
+                SimFileName = null;
                 return false;
             }
 
@@ -486,7 +486,7 @@ namespace ContamBase
         /// </summary>
         public void SimClose()
         {
-            SimFileName = "";
+            SimFileName = null;
             _ZoneFlowData = 0;
             _ZoneMassData = 0;
 
@@ -826,10 +826,10 @@ namespace ContamBase
                 date++; // wrap into next day
                 if (date > 365)
                     date -= 365;
-                nstep = set_day_ofst();
                 // Carries the overflow into the new day. For example, index nstep + 1 becomes step
                 // 1.
                 time_index = NewTimeIndex - nstep;
+                nstep = set_day_ofst();
                 if (ar != null)
                     this.ar(this.date, this.time_index, this.BeginningOfDayString(), this.EndOfDayString(),
                                 this.nstep, this.EndOfSim());
@@ -1082,12 +1082,12 @@ namespace ContamBase
                         tempTime = 0;
                         tempInt++;
                     }
-                    // The simulated day goes into the day field of a fixed date, and the year
-                    // carries no meaning.
-                    id.timeData.Add(new DateTime(2007, 1, tempInt,
+                    // The simulated day of the year is counted from January 1 of a fixed year,
+                    // which carries no meaning.
+                    id.timeData.Add(new DateTime(2007, 1, 1,
                                  Convert.ToInt32(TimeUtilities.HourString(tempTime)),
                                  Convert.ToInt32(TimeUtilities.MinuteString(tempTime)),
-                                 Convert.ToInt32(TimeUtilities.SecondString(tempTime))));
+                                 Convert.ToInt32(TimeUtilities.SecondString(tempTime))).AddDays(tempInt - 1));
                 } // end for (int time)
             } // end for (short day)
 
@@ -1459,14 +1459,15 @@ namespace ContamBase
         private int GetNodeNumber(int iconNumber, nodeType ntype)
         {
 
-            // Returns a 1-based record position, matching the offset layout, or -1. The flow-node
-            // table is preferred, and the mass table is used only when zone flow data is absent.
+            // Returns a 1-based record position, matching the offset layout, or -1: the ambient node,
+            // first in the tables, has no record, so node i has record i. The flow-node table is
+            // preferred, and the mass table is used only when zone flow data is absent.
             if (ZoneFlowDataAvailable)
             {
                 for (int i = 0; i < FlowNodes.Count; i++)
                 {
                     AFNode node = FlowNodes[i];
-                    if (node.Number == iconNumber && node.Type == ntype) return i + 1;
+                    if (node.Number == iconNumber && node.Type == ntype) return i;
                 }
             }
             else if (ZoneMassDataAvailable)
@@ -1474,7 +1475,7 @@ namespace ContamBase
                 for (int i = 0; i < MassNodes.Count; i++)
                 {
                     AFNode node = MassNodes[i];
-                    if (node.Number == iconNumber && node.Type == ntype) return i + 1;
+                    if (node.Number == iconNumber && node.Type == ntype) return i;
                 }
             }
             return -1;
@@ -1575,7 +1576,7 @@ namespace ContamBase
         {
             List<FRES_DAT> fdat = new List<FRES_DAT>();
             long ofst = _ofst_res + _ofst_day +
-                        _size_res * TimeIndex + _ofst_fsd;
+                        _size_res * TimeIndex + _ofst_fsd + _size_fsd * (startIndex + 1);
 
             SimReader.BaseStream.Seek(ofst - 1, SeekOrigin.Begin);
             for (int i = startIndex; i < _nafpt; i++)
@@ -1599,10 +1600,11 @@ namespace ContamBase
         {
             List<ZRES_DAT> zdat = new List<ZRES_DAT>();
             long ofst = _ofst_res + _ofst_day +
-                        _size_res * TimeIndex + _ofst_zsd;
+                        _size_res * TimeIndex + _ofst_zsd + _size_zsd * (startIndex + 1);
 
             SimReader.BaseStream.Seek(ofst - 1, SeekOrigin.Begin);
-            for (int i = startIndex; i < _nafnd; i++)
+            // The ambient node has no record.
+            for (int i = startIndex; i < _nafnd - 1; i++)
             {
                 ZRES_DAT zrecord = new ZRES_DAT();
                 if (version >= 24)
@@ -1625,7 +1627,7 @@ namespace ContamBase
             if (ReadNodeNumber)
             {
                 long ofst = _ofst_res + _ofst_day +
-                        _size_res * TimeIndex + _ofst_csd;
+                        _size_res * TimeIndex + _ofst_csd + _size_csd * FirstIndex;
 
                 SimReader.BaseStream.Seek(ofst - 1, SeekOrigin.Begin);
                 if (this.version >= 24)
