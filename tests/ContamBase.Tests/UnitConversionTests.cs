@@ -48,6 +48,7 @@ public class UnitConversionTests
     public void DisplayUnitsShowTheirValues()
     {
         Convert(UnitTypes.Length, LengthConverter.UnitConvert, "in", 0.0254, 1);
+        Convert(UnitTypes.Speed, SpeedConverter.UnitConvert, "m/h", 1, 3600);
         Convert(UnitTypes.Time, DurationConverter.UnitConvert, "h", 7200, 2);
         Convert(UnitTypes.Density, DensityConverter.UnitConvert, "g/cm³", 1000, 1);
         Convert(UnitTypes.Mol_Diff, MolecularDiffusionConverter.UnitConvert, "cm²/s", 1e-4, 1);

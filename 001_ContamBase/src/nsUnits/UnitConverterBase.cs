@@ -120,7 +120,7 @@ namespace ContamBase.nsUnits
                 case 3:
                     return Value / .44704;
                 case 4:
-                    return (Value / 3600);
+                    return (Value * 3600);
                 case 5:
                     return (Value * 3.6);
                 case 6:
@@ -132,7 +132,7 @@ namespace ContamBase.nsUnits
                 case 9:
                     return (Value * .44704);
                 case 10:
-                    return (Value * 3600);
+                    return (Value / 3600);
                 case 11:
                     return (Value / 3.6);
                 case 12:
