@@ -93,6 +93,7 @@ namespace ContamBase
         public void Rewind()
         {
             this.cSrRead.BaseStream.Seek(0, SeekOrigin.Begin);
+            this.cSrRead.DiscardBufferedData();
         }
 
         public bool EOF()
@@ -304,7 +305,7 @@ namespace ContamBase
             return (dbl);
         }
 
-        public int ReadInteger(ReadTypes Flag, string strFieldTitle, string strFieldContainer)
+        public int ReadInteger(ReadTypes Flag = ReadTypes.nextword, string strFieldTitle = "", string strFieldContainer = "")
         {
             int i;
             string Word;
@@ -329,7 +330,7 @@ namespace ContamBase
             return (i);
         }
 
-        public short ReadShort(ReadTypes Flag, string strFieldTitle, string strFieldContainer)
+        public short ReadShort(ReadTypes Flag = ReadTypes.nextword, string strFieldTitle = "", string strFieldContainer = "")
         {
             short i;
             string Word;
@@ -353,7 +354,7 @@ namespace ContamBase
             return (i);
         }
 
-        public float ReadSingle(ReadTypes Flag, string strFieldTitle, string strFieldContainer)
+        public float ReadSingle(ReadTypes Flag = ReadTypes.nextword, string strFieldTitle = "", string strFieldContainer = "")
         {
             float flt;
             string Word;

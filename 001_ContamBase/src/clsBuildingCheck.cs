@@ -262,7 +262,7 @@ namespace ContamBase
             }
 
             /* build a 'new' SNODE list of controls in subnode drawing */
-            foreach (clsIcon icn in SE.pld.icons)
+            foreach (clsIcon icn in SE.pld.Icons)
             {
                 i1 = icn.number;
                 // Only icons with a positive number and an output subnode symbol add to the new
@@ -1924,7 +1924,7 @@ namespace ContamBase
                 for (int i = 0; i < ld.Icons.Count; i++)
                 {
                     icn = ld.Icons[i];
-                    if (icn.icon == (int)SymbolNums.HALLWAY && ((int)icn.number > 0))
+                    if ((icn.icon == (int)SymbolNums.ROOM || icn.icon == (int)SymbolNums.HALLWAY) && ((int)icn.number > 0))
                     {
                         // Reads the old list, which is replaced only after this loop.
                         z = prj.ZoneList[icn.number];

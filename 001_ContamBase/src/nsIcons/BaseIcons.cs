@@ -36,6 +36,11 @@ namespace ContamBase.nsIcons {
 		public short u_XY, u_Ht, u_T, u_dP, u_A, u_F;
         public Path.path_direction ddir;
 
+		/// <summary>
+		/// The directions a duct leaves a junction in.
+		/// </summary>
+		public enum term_dir { N, S, E, W }
+
 		public enum jct_type
 		{
 			junction = 0,
