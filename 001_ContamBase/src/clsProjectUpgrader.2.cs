@@ -6,6 +6,27 @@ namespace ContamBase
     {
         private partial class C24to30
         {
+            /// <summary>
+            /// The 2.4 file being read.
+            /// </summary>
+            private clsBribemexReader read;
+            /// <summary>
+            /// The 3.0 file being written.
+            /// </summary>
+            private System.IO.StreamWriter write;
+            /// <summary>
+            /// The revision letter of the 2.4 file, e.g. 'a' for "2.4a".
+            /// </summary>
+            private char revision;
+            /// <summary>
+            /// The number of zones that zone_readahead found.
+            /// </summary>
+            private int _nzone;
+            /// <summary>
+            /// Each zone's one-dimensional flag, indexed from 0, as zone_readahead read it.
+            /// </summary>
+            private short[] zone1D;
+
             private bool run_data30()
             {
                 string line;

@@ -13,6 +13,20 @@ namespace ContamBase
     partial class C23to24
     {
       /// <summary>
+      /// The 2.3 file being read; C23toC24 opens it.
+      /// </summary>
+      clsBribemexReader read;
+      /// <summary>
+      /// The 2.4 file being written; C23toC24 opens it on the temp file.
+      /// </summary>
+      System.IO.StreamWriter write;
+      /// <summary>
+      /// The revision letter after the version word, e.g. 'a' for "2.3a", or ' ' when there is
+      /// none.
+      /// </summary>
+      char revision;
+
+      /// <summary>
       /// Returns true when the conversion fails and false when it succeeds. Output always goes to
       /// TempFile first. FileToCreate is produced only on success, by copying TempFile over it.
       /// </summary>
@@ -497,6 +511,19 @@ namespace ContamBase
         write.WriteLine(-999);
         return false;
       }
+
+      /// <summary>
+      /// Filter element section. Returns false, like the other section converters when they
+      /// succeed.
+      /// </summary>
+      bool flte_data24()
+      {
+        // Nothing in this project shows how the filter element section differs between 2.3 and
+        // 2.4, so it is copied unchanged through its -999 line.
+        clsProjectUpgrader.same_data(read, write);
+        return false;
+      }
+
       bool filter_data24()
       {
         int i, j;
@@ -552,6 +579,39 @@ namespace ContamBase
 
         //if OK then write the terminating string
         write.WriteLine(-999);
+        return false;
+      }
+
+      /// <summary>
+      /// Zone section. Returns false, like the other section converters when they succeed.
+      /// </summary>
+      bool zone_data24()
+      {
+        // zone_readahead shows the 2.4 zone record, but nothing in this project shows the 2.3
+        // one or how it differs, so the section is copied unchanged through its -999 line.
+        clsProjectUpgrader.same_data(read, write);
+        return false;
+      }
+
+      /// <summary>
+      /// Junction section. Returns false, like the other section converters when they succeed.
+      /// </summary>
+      bool jct_data24()
+      {
+        // Nothing in this project shows how the junction section differs between 2.3 and 2.4, so
+        // it is copied unchanged through its -999 line.
+        clsProjectUpgrader.same_data(read, write);
+        return false;
+      }
+
+      /// <summary>
+      /// Duct section. Returns false, like the other section converters when they succeed.
+      /// </summary>
+      bool duct_data24()
+      {
+        // Nothing in this project shows how the duct section differs between 2.3 and 2.4, so
+        // it is copied unchanged through its -999 line.
+        clsProjectUpgrader.same_data(read, write);
         return false;
       }
     }
