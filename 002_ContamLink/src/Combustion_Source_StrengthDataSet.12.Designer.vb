@@ -449,12 +449,6 @@ Partial Public Class Combustion_Source_StrengthDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewTypeRow() As TypeRow
-            Return CType(Me.NewRow,TypeRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New TypeRow(builder)
         End Function
@@ -499,12 +493,6 @@ Partial Public Class Combustion_Source_StrengthDataSet
             If (Not (Me.TypeRowDeletingEvent) Is Nothing) Then
                 RaiseEvent TypeRowDeleting(Me, New TypeRowChangeEvent(CType(e.Row,TypeRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveTypeRow(ByVal row As TypeRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

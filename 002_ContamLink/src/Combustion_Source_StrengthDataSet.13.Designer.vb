@@ -228,12 +228,6 @@ Partial Public Class Combustion_Source_StrengthDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewContaminant_PropertiesRow() As Contaminant_PropertiesRow
-            Return CType(Me.NewRow,Contaminant_PropertiesRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Contaminant_PropertiesRow(builder)
         End Function
@@ -278,12 +272,6 @@ Partial Public Class Combustion_Source_StrengthDataSet
             If (Not (Me.Contaminant_PropertiesRowDeletingEvent) Is Nothing) Then
                 RaiseEvent Contaminant_PropertiesRowDeleting(Me, New Contaminant_PropertiesRowChangeEvent(CType(e.Row,Contaminant_PropertiesRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveContaminant_PropertiesRow(ByVal row As Contaminant_PropertiesRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

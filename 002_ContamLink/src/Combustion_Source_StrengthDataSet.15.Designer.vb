@@ -157,14 +157,6 @@ Partial Public Class Combustion_Source_StrengthDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property UncertaintyColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUncertainty
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property Max_Emission_FactorColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnMax_Emission_Factor
