@@ -63,7 +63,7 @@ namespace ContamBase
                 for (i = 0; i < datapoints.NumberOfDataPoints; i++)
                 {
                     clsCtmFileDataPoint thisDatapoint = datapoints.GetDataPointByIndex(i);
-                    s.Write("{0}\t{1}\t", DateUtilities.IntDateXToStringDateX(thisDatapoint.date), TimeUtilities.IntTimeToStringTime(thisDatapoint.time));
+                    s.Write("{0}\t{1}\t", DateUtilities.IntDateXToStringDateX((short)((thisDatapoint.date - 1) % 365 + 1)), TimeUtilities.IntTimeToStringTime(thisDatapoint.time));
                     for (int j = 0; j < thisDatapoint.concs.GetLength(0); j++)
                         s.Write("{0}\t", thisDatapoint.concs[j].ToIG6String());
                     s.WriteLine();
@@ -106,7 +106,7 @@ namespace ContamBase
             int i;
             int j;
             // A range that wraps past year end is extended, so start 350 and end 10 run days 350
-            // through 375.
+            // through 375; CtmFileSave writes day 366 as 1/1.
             int nd = endDate < startDate ? endDate + 365 : endDate;
             int n;
             for (short d = startDate; d <= nd; d++)

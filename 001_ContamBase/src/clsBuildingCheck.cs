@@ -2175,8 +2175,7 @@ namespace ContamBase
         /// <summary>
         /// Checks one level: zone fill, ambient placement, paths and junctions, icons without
         /// elements, undefined CVF or DVF controls, and actuator links. The "zone not defined"
-        /// message is added only once per level. Several checks assign err directly, so a later
-        /// clean check can clear an earlier true.
+        /// message is added only once per level. An error found stays found.
         /// </summary>
         private bool level_check()
         {
@@ -2294,7 +2293,7 @@ namespace ContamBase
                         if ((t1 & (int)Symbold.PA_gen) != 0 && t2 != (int)SymbolNums.AHS &&
                             t2 != (int)SymbolNums.SUPPLY && t2 != (int)SymbolNums.RETURN)
                         {
-                            err = path_check(row, col);
+                            err |= path_check(row, col);
                         }
                     }
                     // Junctions.
@@ -2304,7 +2303,7 @@ namespace ContamBase
 
                         if ((t1 & (int)Symbold.J_gen) != 0)
                         {
-                            err = jct_check(row, col);
+                            err |= jct_check(row, col);
                         }
                     }
                     // Sub-level junctions.
@@ -2313,7 +2312,7 @@ namespace ContamBase
                         t1 = (int)prj.SketchArrays.Symbols[prj.SketchArrays.SLDucts[row, col]];
                         if ((t1 & (int)Symbold.J_gen) != 0)
                         {
-                            err = jct_check(row, col);
+                            err |= jct_check(row, col);
                         }
                     }
                     col++;

@@ -968,11 +968,12 @@ namespace ContamBase
                     SetDate(k_date);
                 else
                     SetDate((short)(k_date - 365));
-                // All steps of each day are read, not just those from startTime to endTime.
-                for (k_time = 0; k_time <= nstep; k_time++)
+                // All steps of each day are read, not just those from startTime to endTime. A day's
+                // last step rolls into the next day's step 0, so each later day starts at step 1.
+                for (k_time = k_date == data.startDate ? 0 : 1; k_time <= nstep; k_time++)
                 {
-                    int tempInt = date;
                     SetTimeIndex(k_time);
+                    int tempInt = date;
 
                     // evaluate requested result based on datatype needed
                     switch (data.dtype)

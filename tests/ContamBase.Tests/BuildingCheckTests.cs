@@ -66,6 +66,18 @@ public class BuildingCheckTests
     }
 
     [Fact]
+    public void KeepsAnErrorFoundBeforeAGoodPath()
+    {
+        var prj = Project(new pl_orfc(false));
+        var level = (Level)prj.PathList[1].ld;
+        prj.PathList.Add(new Path { afe = new pl_orfc(false), dir = Path.path_direction.NtoS, ld = level });
+        level.Icons.Add(new clsIcon { icon = (short)SymbolNums.WALL_NS, row = 3, col = 4 });
+        level.Icons.Add(new clsIcon { icon = (short)SymbolNums.DOOR, row = 3, col = 4, number = 3 });
+
+        Assert.True(Check(prj));
+    }
+
+    [Fact]
     public void TestsTheHeadersOfTheWeatherAndContaminantFiles()
     {
         var errors = TestFiles.Errors();

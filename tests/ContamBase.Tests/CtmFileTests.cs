@@ -1,3 +1,4 @@
+using System.Linq;
 using System.IO;
 using ContamBase;
 using ContamBase.nsElements;
@@ -29,6 +30,18 @@ public class CtmFileTests
             "2 !number of species", "A", "B", "!Date\tTime\tA\tB\t",
             "1/1\t00:00:00\t1\t5\t", "1/1\t12:00:00\t1\t5\t", "1/1\t24:00:00\t2\t5\t",
             "1/2\t00:00:00\t2\t5\t", "1/2\t12:00:00\t3\t5\t", "1/2\t24:00:00\t3\t5\t" }, lines);
+    }
+
+    [Fact]
+    public void WritesARangeOverTheYearEndAsTheDatesItStandsFor()
+    {
+        var ctm = new clsCtmFile { startDate = 365, endDate = 1 };
+        Add(ctm, "A", (365, 0, 1f));
+        string file = TestFiles.Temp(".ctm");
+
+        Assert.False(ctm.CtmFileSave(file));
+
+        Assert.Equal(new[] { "12/31\t00:00:00\t1\t", "12/31\t24:00:00\t1\t", "1/1\t00:00:00\t1\t", "1/1\t24:00:00\t1\t" }, File.ReadAllLines(file).Skip(7));
     }
 
     [Fact]

@@ -134,6 +134,15 @@ public class SimReaderTests
     }
 
     [Fact]
+    public void ASeriesOverTwoDaysHoldsEachTimeOnce()
+    {
+        var series = Open(Project()).GetItemDataOverTime(new clsSimReader.DataNeeded
+        { dtype = clsSimReader.DataNeeded.dataType.zonetemperature, iconNumber = 2, startDate = 40, startTime = 3600, endDate = 41, endTime = 7200 });
+        Assert.Equal(Enumerable.Range(1, 26).Select(h => new DateTime(2007, 2, 9).AddHours(h)), series.timeData);
+        Assert.Equal(new[] { 40222f, 41002f, 41012f }, series.valueData.Skip(22).Take(3));
+    }
+
+    [Fact]
     public void ReadsTheCellsOfOneDimensionalZones()
     {
         var prj = Project();

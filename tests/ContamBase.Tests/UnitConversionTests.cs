@@ -54,6 +54,9 @@ public class UnitConversionTests
         Convert(UnitTypes.Mol_Diff, MolecularDiffusionConverter.UnitConvert, "cm²/s", 1e-4, 1);
         Convert(UnitTypes.Time_Constant, TimeConstantConverter.UnitConvert, "1/dy", 1, 86400);
         Convert(UnitTypes.Volume, VolumeConverter.UnitConvert, "dm³", 1, 1000);
+        // 1 kg/s on a m² is 1759.87 scfm on 10.764 ft², 163.50 scfm/ft²
+        Convert(UnitTypes.FlowPerArea, FlowPerAreaConverter.UnitConvert, "scfm/ft²", 1, 1759.8671096345518 * 0.09290304);
+        Convert(UnitTypes.FlowPerArea, FlowPerAreaConverter.UnitConvert, "lb/s/ft²", 1, 2.204622622 * 0.09290304);
     }
 
     [Fact]

@@ -34,8 +34,22 @@ public class ViewModelTests
         Assert.Equal("The name heater is already used.", vm.GetErrorMessage());
         vm.Name = "";
         Assert.Equal("A name must be given.", errors["Name"]);
+        vm.Name = "gas stove";
+        Assert.Equal("A name must not contain a space.", errors["Name"]);
         vm.Name = "stove";
         Assert.True(vm.IsValid());
         Assert.Null(vm.GetErrorMessage());
+    }
+
+    [Fact]
+    public void EditedSpeciesIsCopiedBackToTheSource()
+    {
+        var co = new Species { Name = "CO" };
+        var hcho = new Species { Name = "HCHO" };
+        var source = new Constant_Source(co) { Name = "stove" };
+        var copy = source.Copy();
+        new ConstantSourceViewModel(copy, new ObservableCollection<IBaseElement>(), new ObservableCollection<ISpecies> { co, hcho }).SpeciesIndex = 1;
+        copy.CopyTo(source);
+        Assert.Same(hcho, source.Species);
     }
 }

@@ -28,7 +28,7 @@ namespace ContamBase.nsUnits
                     break;
 
                 case 1:
-                    return Value * 1759.8671096345518 / 0.09290304;
+                    return Value * 1759.8671096345518 * 0.09290304;
 
                 case 2:
                     return Value * 830.5647840531561;
@@ -42,10 +42,10 @@ namespace ContamBase.nsUnits
                     return Value * 3600 / rho20;
 
                 case 5:
-                    return Value * 2.204622622 / 0.09290304;
+                    return Value * 2.204622622 * 0.09290304;
 
                 case 6:
-                    return Value * 60 * 1759.8671096345518 / 0.09290304;
+                    return Value * 60 * 1759.8671096345518 * 0.09290304;
 
                 case 7:
                     return Value * 60 * 830.5647840531561; // assume standard dry air
@@ -54,7 +54,7 @@ namespace ContamBase.nsUnits
                     return Value * 3600;
 
                 case 9:
-                    return Value * 0.0005682247224949029 * 0.09290304; // assume standard dry air
+                    return Value * 0.0005682247224949029 / 0.09290304; // assume standard dry air
 
                 case 10:
                     return Value * 0.001204; // assume standard dry air
@@ -66,10 +66,10 @@ namespace ContamBase.nsUnits
                     return Value / 3600 * rho20;
 
                 case 13:
-                    return Value * 0.45359237 * 0.09290304;
+                    return Value * 0.45359237 / 0.09290304;
 
                 case 14:
-                    return Value / 60 * 0.0005682247224949029 * 0.09290304;
+                    return Value / 60 * 0.0005682247224949029 / 0.09290304;
 
                 case 15:
                     return Value / 60 * 0.001204;

@@ -4,8 +4,8 @@ using ContamBase.nsElements;
 namespace ContamBase.nsViewModel
 {
     /// <summary>
-    /// The base of the view models that edit an element. The element's name must be given and
-    /// must differ from the names of the other elements of its list.
+    /// The base of the view models that edit an element. The element's name must be given, must
+    /// hold no space and must differ from the names of the other elements of its list.
     /// </summary>
     public abstract class BaseElementViewModel : ValidatedViewModel
     {
@@ -32,6 +32,7 @@ namespace ContamBase.nsViewModel
         {
             if (PropertyName != "Name") return null;
             if (string.IsNullOrEmpty(Name)) return "A name must be given.";
+            if (Name.Contains(" ")) return "A name must not contain a space.";
             foreach (IBaseElement other in elementList)
             {
                 if (other != element && other.Name == Name) return "The name " + Name + " is already used.";

@@ -69,6 +69,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
             BLS.Description = this.Description;
             BLS.FilmDensityOfAir = this.FilmDensityOfAir;
             BLS.Name = this.Name;
+            BLS.Species = this.Species;
             BLS.Partition_Coefficient = this.Partition_Coefficient;
             BLS.U_afmtc = this.U_afmtc;
             BLS.U_amua = this.U_amua;

@@ -46,12 +46,12 @@ namespace ContamBase.nsElements.nsSourceSinkElements
 		
 		public ITyped_Source CopyTo(ITyped_Source BurstSource)
 		{
-			// Throws InvalidCastException if the target is not a Burst_Source; Species is not
-			// copied.
+			// Throws InvalidCastException if the target is not a Burst_Source.
 			Burst_Source css = (Burst_Source)BurstSource;
 			css.Description = this.Description;
             css.MassAddedToZone = this.MassAddedToZone;
 			css.Name = this.Name;
+			css.Species = this.Species;
 			css.Umass = this.Umass;
 
 			return css;

@@ -56,6 +56,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
             cs.GenerationRateUnits = this.GenerationRateUnits;
             cs.RemovalRate = this.RemovalRate;
             cs.Name = this.Name;
+            cs.Species = this.Species;
             cs.RemovalRateUnits = this.RemovalRateUnits;
 
             return cs;

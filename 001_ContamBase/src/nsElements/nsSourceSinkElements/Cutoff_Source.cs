@@ -63,6 +63,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
 
 			copy.Description = this.Description;
 			copy.Name = this.Name;
+			copy.Species = this.Species;
 
 			return copy;
 

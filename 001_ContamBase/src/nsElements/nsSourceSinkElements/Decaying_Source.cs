@@ -78,6 +78,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
             newSource.InitialEmissionRate = InitialEmissionRate;
             newSource.u_ier = u_ier;
             newSource.Name = Name;
+            newSource.Species = Species;
             return DeacyingSource;
         }
     }

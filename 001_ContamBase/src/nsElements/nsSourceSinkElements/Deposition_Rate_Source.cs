@@ -32,6 +32,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
 			copy.u_dr = this.u_dr;
 			copy.Description = this.Description;
 			copy.Name = this.Name;
+			copy.Species = this.Species;
 
 			return copy;
 		}

@@ -74,6 +74,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
             d.Description = this.Description;
             d.dV = this.dV;
             d.Name = this.Name;
+            d.Species = this.Species;
             d.R = this.R;
             d.rA = this.rA;
             d.u_dA = this.u_dA;

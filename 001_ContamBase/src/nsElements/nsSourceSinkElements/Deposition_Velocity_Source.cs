@@ -62,6 +62,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
 
 			copy.Description = this.Description;
 			copy.Name = this.Name;
+			copy.Species = this.Species;
 
 			return copy;
 

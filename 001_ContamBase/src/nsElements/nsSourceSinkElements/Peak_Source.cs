@@ -84,6 +84,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
             Peak_Source newps = (Peak_Source)PeakSource;
             newps.Description = Description;
             newps.Name = Name;
+            newps.Species = Species;
             newps.PeakEmissionRate = PeakEmissionRate;
             newps.u_per = u_per;
             newps.ShapeCoefficient = ShapeCoefficient;

@@ -54,6 +54,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
 			copy.u_t = this.u_t;
 			copy.Description = this.Description;
 			copy.Name = this.Name;
+			copy.Species = this.Species;
 
 			return copy;
 		}

@@ -34,6 +34,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
 			copy.PressureExponent = this.PressureExponent;
 			copy.Description = this.Description;
 			copy.Name = this.Name;
+			copy.Species = this.Species;
 
 			return copy;
 		}
