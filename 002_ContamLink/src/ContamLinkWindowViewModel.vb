@@ -128,6 +128,9 @@ Public Class ContamLinkWindowViewModel
         ViewService.AddKey("EditSpecies")
         ViewService.AddKey("EditSUP")
         ViewService.AddKey("dataPopup")
+        ' The super source dialog's Edit and New buttons run the Library tab's flows.
+        SuperSourceViewModel.EditSource = AddressOf EditSource
+        SuperSourceViewModel.NewSource = AddressOf NewSource
     End Sub
 
 #Region "Database User Functions"
@@ -154,17 +157,16 @@ Public Class ContamLinkWindowViewModel
             vm.PartDepDBFullpath = PartDepDBPath
 
             selectionView.DataContext = vm
-            ' All four view toggles start disabled. Only the MIBENIX and PartCoef branches below turn
-            ' their own pair back on.
-            MaterialsEnabled = False
-            ReferencesEnabled = False
-            CategoriesEnabled = False
-            DivisionsEnabled = False
-
             selectionView.Owner = MainWindowView
-            ' Everything below runs only on OK. On cancel the stored paths and the open database
-            ' stay unchanged.
+            ' Everything below runs only on OK. On cancel the stored paths, the open database and
+            ' its view toggles stay unchanged.
             If selectionView.ShowDialog Then
+                ' All four view toggles start disabled. Only the MIBENIX and PartCoef branches
+                ' below turn their own pair back on.
+                MaterialsEnabled = False
+                ReferencesEnabled = False
+                CategoriesEnabled = False
+                DivisionsEnabled = False
 
                 BrowseDetailList.Clear()
                 SearchDetailList.Clear()
@@ -869,8 +871,11 @@ Public Class ContamLinkWindowViewModel
             EditSpeciesView.Owner = MainWindowView
             If EditSpeciesView.ShowDialog Then
                 ' On OK the edited copy takes the original's place, under its possibly changed
-                ' name.
+                ' name, in the library and in every source of the species.
                 ContamLibrary.SpeciesList.Add(copyspec.NameElement, copyspec)
+                For Each src As Simple_Source In ContamLibrary.SourceElementList.OfType(Of Simple_Source)()
+                    If src.Species Is specelm Then src.Species = copyspec
+                Next
             Else
                 ' On cancel the untouched original goes back into the library under its own name.
                 ContamLibrary.SpeciesList.Add(specelm.NameElement, specelm)
@@ -943,7 +948,10 @@ Public Class ContamLinkWindowViewModel
 
 #Region "Source Functions"
 
-    Public Sub NewSource()
+    ''' <summary>
+    ''' Returns the new source, or Nothing when none was made.
+    ''' </summary>
+    Public Function NewSource() As ITyped_Source
         Dim src As ITyped_Source = Nothing
         Dim EditSourceView As IViewVB = Nothing
 
@@ -956,7 +964,7 @@ Public Class ContamLinkWindowViewModel
         ' species must exist. The species numbered 1 is used.
         If ContamLibrary.SpeciesList.Count = 0 Then
             MessageBox.Show("You must have a species defined in the library first.", "No species defined", MessageBoxButton.OK, MessageBoxImage.Warning)
-            Exit Sub
+            Return Nothing
         End If
         Dim vm As New SourcePickViewModel
         Dim SourceTypeView As IViewVB = ViewService.GetView("PickSourceModel")
@@ -1050,9 +1058,11 @@ Public Class ContamLinkWindowViewModel
             If EditSourceView.ShowDialog Then
                 ' The new source is added only on OK; a cancelled one is discarded.
                 ContamLibrary.SourceElementList.Add(src.NameElement, src)
+                Return src
             End If
         End If
-    End Sub
+        Return Nothing
+    End Function
 
     Public Sub DeleteSource()
         ' This command is enabled only when no super source uses the selected source (see
@@ -1060,11 +1070,14 @@ Public Class ContamLinkWindowViewModel
         ContamLibrary.SourceElementList.Remove(SelectedSource.NameElement)
     End Sub
 
-    Public Sub EditSource()
+    ''' <summary>
+    ''' Edits the given source, or the selected one when none is given.
+    ''' </summary>
+    Public Sub EditSource(Optional ByVal Source As ITyped_Source = Nothing)
 
         Dim EditSourceView As IViewVB = Nothing
 
-        Dim myDead As ITyped_Source = SelectedSource
+        Dim myDead As ITyped_Source = If(Source, SelectedSource)
         Dim mysource As ITyped_Source = Nothing
         ' The source is taken out of the library before the editor opens, so the element list
         ' built next holds only the other sources. The Add at the end of this method puts it back.

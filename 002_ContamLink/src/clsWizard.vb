@@ -247,6 +247,7 @@ Public Class clsWizard
             ' reports True.
             Return Steps.Done
         Else
+            popup.Close()
             Return Steps.Cancel
         End If
     End Function
@@ -511,7 +512,7 @@ Public Class clsWizard
                 If strNames.Length > 71 Then strNames = strNames.Substring(0, 71)
 
                 Dim dDiameter As Single
-                If Not Matrl.Is_Median_Diameter__um_Null Then
+                If Not Matrl.Is_Mean_Diameter__um_Null Then
                     dDiameter = CSng(Matrl._Mean_Diameter__um_)
                 Else
                     dDiameter = 0
@@ -942,8 +943,9 @@ Public Class clsWizard
         End Select
 
         ' The source name comes from the species name through AnyNameToElementName. Unlike the
-        ' combined source, it is not cut to 15 characters here.
-        currSource.Name = sourceName
+        ' combined source, it is not cut to 15 characters here. It is set through the view model
+        ' so that the dialog shows it.
+        CType(defineView.DataContext, ContamBase.nsViewModel.BaseElementViewModel).Name = sourceName
         Dim popup As IPopupView = ContamLinkWindowViewModel.ViewService.GetView("dataPopup")
         popup.Open(defineView, objData)
         defineView.Owner = ContamLinkWindowViewModel.MainWindowView

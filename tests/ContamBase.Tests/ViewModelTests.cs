@@ -52,4 +52,24 @@ public class ViewModelTests
         copy.CopyTo(source);
         Assert.Same(hcho, source.Species);
     }
+
+    [Fact]
+    public void SuperSourceDialogEditsAndMakesSourcesThroughTheProgram()
+    {
+        var stove = new Constant_Source(new Species { Name = "CO" }) { Name = "stove" };
+        var heater = new Constant_Source(stove.Species) { Name = "heater" };
+        var vm = new SuperSourceViewModel(new Super_Source(), new ObservableCollection<IBaseElement>(), new ObservableCollection<ITyped_Source> { stove });
+        ITyped_Source edited = null;
+        SuperSourceViewModel.EditSource = source => edited = source;
+        vm.SelectedSubElement = stove;
+        vm.EditElement();
+        Assert.Same(stove, edited);
+
+        foreach (ITyped_Source made in new ITyped_Source[] { null, new Super_Source(), heater })
+        {
+            SuperSourceViewModel.NewSource = () => made;
+            vm.NewElement();
+        }
+        Assert.Equal(new[] { stove, heater }, vm.AvailableElementsList);
+    }
 }

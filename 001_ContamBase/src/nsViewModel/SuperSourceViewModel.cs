@@ -149,14 +149,25 @@ namespace ContamBase.nsViewModel
                 SelectedSubElement = SubElementList[0];
         }
 
+        /// <summary>
+        /// Set by the program: edits a source in its own dialog, and makes a new source through
+        /// the source-type picker, returning null when none was made.
+        /// </summary>
+        public static Action<ITyped_Source> EditSource;
+        public static Func<ITyped_Source> NewSource;
+
         public void EditElement()
         {
-
+            if (SelectedSubElement != null)
+                EditSource(SelectedSubElement);
         }
 
         public void NewElement()
         {
-            
+            // As in the program's lists, a super source can't be picked as a sub-source.
+            ITyped_Source source = NewSource();
+            if (source != null && source.Source_Type != enumSourceType.Super)
+                AvailableElementsList.Add(source);
         }
 
         protected override string ValidateProperty(string PropertyName)
