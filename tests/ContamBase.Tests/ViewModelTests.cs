@@ -72,4 +72,17 @@ public class ViewModelTests
         }
         Assert.Equal(new[] { stove, heater }, vm.AvailableElementsList);
     }
+
+    [Fact]
+    public void SuperSourceAddSkipsAnEmptySelection()
+    {
+        var stove = new Constant_Source(new Species { Name = "CO" }) { Name = "stove" };
+        var vm = new SuperSourceViewModel(new Super_Source { Name = "kitchen" }, new ObservableCollection<IBaseElement>(), new ObservableCollection<ITyped_Source> { stove });
+        vm.SelectedAvailableElement = stove;
+        vm.AddSubElement();
+        vm.SelectedAvailableElement = null;
+        vm.AddSubElement();
+        Assert.Equal(new[] { stove }, vm.SubElementList);
+        Assert.Equal("A super source element requires at least 2 sub elements.", ((IDataErrorInfo)vm)["SubElementList"]);
+    }
 }

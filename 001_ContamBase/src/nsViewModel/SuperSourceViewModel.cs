@@ -129,9 +129,8 @@ namespace ContamBase.nsViewModel
         #region Methods
         public void AddSubElement()
         {
-            // Skips an element already in the list. A null selection still passes this check and
-            // gets added.
-            if (!SubElementList.Contains(SelectedAvailableElement))
+            // Skips a null selection and an element already in the list.
+            if (SelectedAvailableElement != null && !SubElementList.Contains(SelectedAvailableElement))
             {
                 SubElementList.Add(SelectedAvailableElement);
                 OnPropertyChanged("SubElementList");
