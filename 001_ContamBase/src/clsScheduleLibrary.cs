@@ -165,11 +165,12 @@ namespace ContamBase
 				SWriter.WriteLine("{0,3} {1,4} {2,4} {3}{4}", i + 1, w.utyp, w.ucnv, w.Name + System.Environment.NewLine, w.Description);
 				for (j = 0; j < 12; j++)
 				{
-					// The error is raised but the next line still dereferences the slot, so an
-					// empty slot throws.
+					// The error is raised and the empty slot is written as 0.
 					if (w.GetDaySchedule(j) == null)
 					{
 						clsProject.MessagePasser.RaiseError(2, "Bad week-schedule: " + w.Name);
+						SWriter.Write(" {0}", 0);
+						continue;
 					}
 					// A day schedule absent from the list gives IndexOfKey -1, which is written as
 					// 0.

@@ -55,7 +55,9 @@ public class ScheduleTests
     public void ReportsMismatchedNumbersAndBadDaySchedules()
     {
         var errors = TestFiles.Errors();
-        Read(Days.Replace("  2    2", "  3    2"), Weeks.Replace(" 2 1 1", " 9 1 1"));
+        var library = Read(Days.Replace("  2    2", "  3    2"), Weeks.Replace(" 2 1 1", " 9 1 1"));
         Assert.Equal(new[] { "2 Day-schedule number mis-match: 2", "2 Bad day-schedule: 9" }, errors);
+        Assert.Contains("\n 0 1 1 1 1 1 2 2 2 2 2 2", TestFiles.Written(library.wschd_save));
+        Assert.Equal("2 Bad week-schedule: week", errors[2]);
     }
 }
