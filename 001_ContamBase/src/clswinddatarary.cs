@@ -278,7 +278,10 @@ namespace ContamBase
                 else if (TempWPProfile.type == 3)
                 {
                     TempWPProfile.cp = new float[4];
-                    wp_htrig(TempWPProfile.npts, TempWPProfile.azm_array, TempWPProfile.coef, TempWPProfile.cp);
+                    if (wp_htrig(TempWPProfile.npts, TempWPProfile.azm_array, TempWPProfile.coef, TempWPProfile.cp) == 0)
+                    {
+                        TempWPProfile.type = 1;
+                    }
                 }
                 else
                     TempWPProfile.type = 1; //piecewise linear estimation

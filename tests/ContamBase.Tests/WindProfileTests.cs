@@ -45,11 +45,12 @@ public class WindProfileTests
     }
 
     [Fact]
-    public void SplineWithTooFewPointsFallsBackToLinear()
+    public void FitsWithTooFewPointsFallBackToLinear()
     {
         var errors = TestFiles.Errors();
-        var winds = Read("1\n1 2 2 short\n\n0 0.5\n360 0.5\n-999\n");
+        var winds = Read("2\n1 2 2 short\n\n0 0.5\n360 0.5\n2 2 3 trig\n\n0 0.5\n360 0.5\n-999\n");
         Assert.Equal(1, winds.GetWPProfileByNumber(1).type);
+        Assert.Equal(1, winds.GetWPProfileByNumber(2).type);
         Assert.Equal(new[] { "2 too few data points for spline" }, errors);
     }
 
