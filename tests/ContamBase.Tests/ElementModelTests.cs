@@ -22,6 +22,14 @@ public class ElementModelTests
     }
 
     [Fact]
+    public void ConcentrationUnitsWithoutACounterpartMapToTheFirst()
+    {
+        // MDP's Bq/kg has no mass-only counterpart; its kg/m³ is the mass list's fourth unit
+        Assert.Equal(0, SpeciesUtilities.ConvertConcUnits(UnitTypes.Concentration_MDP, UnitTypes.Concentration_M, 3));
+        Assert.Equal(3, SpeciesUtilities.ConvertConcUnits(UnitTypes.Concentration_MDP, UnitTypes.Concentration_M, 7));
+    }
+
+    [Fact]
     public void PowerLawSourceGivesItsEmissionAtTheModelTimeAndCopiesApart()
     {
         var source = new PowerLaw_Source(new Species { Name = "CO" }) { Name = "pl", PLconstant = 2f, PLexponent = 1f, TriggerTime = 7200f };

@@ -30,9 +30,10 @@ namespace ContamBase.nsElements
                         case UnitTypes.Concentration_MD: return unit;
                         case UnitTypes.Concentration_MP:
                         case UnitTypes.Concentration_M:
-                            // Indexes 3 to 6 exist only in the MDP list; above 2 the M and MP
-                            // lists are the MDP list shifted down by four, e.g. 7 becomes 3.
-                            if (unit > 2) return (short)(unit - 4);
+                            // Indexes 3 to 6 exist only in the MDP list, so they map to zero; above 6
+                            // the M and MP lists are the MDP list shifted down by four, e.g. 7 becomes 3.
+                            if ((unit > 2) && (unit < 7)) return 0;
+                            else if (unit > 6) return (short)(unit - 4);
                             else return unit;
                         case UnitTypes.Concentration_P:
                             // Indexes that have no counterpart in the P list map to zero.
