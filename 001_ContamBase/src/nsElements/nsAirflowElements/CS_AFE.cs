@@ -32,7 +32,7 @@ namespace ContamBase.nsElements.nsAirflowElements
 
         public cs_afe Copy()
         {
-            cs_afe clone = new cs_afe((short)((int)afeType - CurveTypeOffset), (this.dd == null) ? false : true);
+            cs_afe clone = new cs_afe((short)((int)afeType - ((this.dd == null) ? CurveTypeOffset : DuctCurveTypeOffset)), (this.dd == null) ? false : true);
             if (dd != null)
                 clone.dd = dd.Copy();
             clone.Description = Description;
