@@ -264,6 +264,7 @@ namespace ContamBase.nsIcons
                 NewZone.CC0.Add(ci.Copy());
             }
             NewZone.cdaxis = this.cdaxis;
+            NewZone.cfd_pname = this.cfd_pname;
             NewZone.celldx =this.celldx;
             NewZone.color = this.color;
             if (ConcentrationResults != null)
