@@ -86,9 +86,25 @@ namespace ContamBase.nsViewModel
 		{
 			get { return speciesNameList.IndexOf(css.Species.Name); }
 
-			// Only the species changes here; the unit list stays as it was built for the previous
-			// species.
-			set { css.Species = SpeciesList[value]; }
+			// When the concentration unit type changes, the unit is mapped to the new type and
+			// the unit list is rebuilt, as for a species; the displayed values are then
+			// reformatted for the new species.
+			set
+			{
+				UnitTypes oldUnitType = css.Species.GetConcUnitType();
+				css.Species = SpeciesList[value];
+				if (css.Species.GetConcUnitType() != oldUnitType)
+				{
+					css.u_c = SpeciesUtilities.ConvertConcUnits(oldUnitType, css.Species.GetConcUnitType(), css.u_c);
+					RefreshConcentrationUnits();
+					CutoffConcentrationUnits.MoveCurrentTo(ConcentrationUnitStrings[css.u_c]);
+				}
+
+				ConSSConverter.SpeciesForConversion = css.Species;
+				GenerationRateString = NumberFormater.Format(ConSSConverter.UnitConvert(css.GenerationRate, css.u_g, UnitDirection.base_to_non_base));
+				ConcentrationConverter.SpeciesForConversion = css.Species;
+				CutoffConcentrationString = NumberFormater.Format(ConcentrationConverter.UnitConvert(css.CutoffConcentration, css.u_c, UnitDirection.base_to_non_base));
+			}
 		}
 
 		public Cutoff_Source Source
