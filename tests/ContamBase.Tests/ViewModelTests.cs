@@ -42,6 +42,19 @@ public class ViewModelTests
     }
 
     [Fact]
+    public void PowerLawEmissionTypedInOutlivesAChangeOfSpecies()
+    {
+        var co = new Species { Name = "CO", MolecularWeight = 28.01f };
+        var source = new PowerLaw_Source(co) { Name = "pl", PLconstant = 1e-6f, PLexponent = 1f, TriggerTime = 7200f, u_pc = (short)ContamBase.nsUnits.enumUnitStandard.mgh };
+        var vm = new PowerLawSourceViewModel(source, new ObservableCollection<IBaseElement>(), new ObservableCollection<ISpecies> { co });
+        IDataErrorInfo errors = vm;
+        vm.InitialEmissionFactorString = "4";
+        Assert.Null(errors["InitialEmissionFactorString"]);
+        vm.SpeciesIndex = 0;
+        Assert.Equal(4, double.Parse(vm.InitialEmissionFactorString, System.Globalization.CultureInfo.InvariantCulture), 4);
+    }
+
+    [Fact]
     public void EditedSpeciesIsCopiedBackToTheSource()
     {
         var co = new Species { Name = "CO" };

@@ -213,6 +213,7 @@ namespace ContamBase.nsViewModel
 					// Inverse of the constructor formula: a = Ep * (t/3600)^n. Example: Ep = 1
 					// mg/h, t = 7200 s, n = 1 gives a = 2 mg/h.
 					double newCoef = Ep_mgh * Math.Pow(Source.TriggerTime / 3600.0F, Source.PLexponent);
+					a = newCoef;
 
 					CoefficientString = NumberFormater.Format(newCoef);
 
