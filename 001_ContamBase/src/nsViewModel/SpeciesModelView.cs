@@ -55,7 +55,7 @@ namespace ContamBase.nsViewModel
 
             // Molecular weight has no unit choice, so it is shown as plain ToString text and not
             // through NumberFormater.
-            MolecularWeightString = Species.MolecularWeight.ToString();
+            MolecularWeightString = Species.MolecularWeight.ToString(System.Globalization.CultureInfo.InvariantCulture);
             SpecificHeatString = NumberFormater.Format(SpecHeatConverter.UnitConvert(Species.SpecificHeat, Species.SpecificHeatUnits, UnitDirection.base_to_non_base));
             MolecularDiffusionString = NumberFormater.Format(MolecularDiffusionConverter.UnitConvert(Species.MolecularDiffusion, Species.MolecularDiffusionUnits, UnitDirection.base_to_non_base));
             MeanDiameterString = NumberFormater.Format(LengthConverter.UnitConvert(Species.MeanDiameter, Species.MeanDiameterUnits, UnitDirection.base_to_non_base));
