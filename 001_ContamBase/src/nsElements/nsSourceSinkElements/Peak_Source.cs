@@ -41,7 +41,7 @@ namespace ContamBase.nsElements.nsSourceSinkElements
             PeakEmissionRate = (float)2.77778E-10;
             // Index 29 in the ConSS unit list; the matching conversion is Value times 1E6 times
             // 3600.
-            u_per = 29; //just to default this to something, this is mg/hr
+            u_per = (short)enumUnitStandard.mgh; //just to default this to something, this is mg/hr
             TimeOfPeak = 1.0f;
             u_t = 1; //just to default this to something, this is hours
         }
