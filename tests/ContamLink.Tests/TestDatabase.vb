@@ -1,7 +1,7 @@
 Imports System.Collections.ObjectModel
 
 ''' <summary>
-''' Builds a database file in a temporary folder from a shipped schema (002_ContamLink/db) and a
+''' Builds a database file in a temporary folder from a shipped schema (ContamLink/db) and a
 ''' test's own rows, and walks the trees the program shows.
 ''' </summary>
 Friend Module TestDatabase
