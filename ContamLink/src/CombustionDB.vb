@@ -421,15 +421,17 @@ Public Class CombustionDB
         ' Emission Factors table from being changed by an EF_ID-only result.
         daCombustionDB.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Emission Factors1", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("EF_ID", "EF_ID")})})
 
-        daCombustionDB.Fill(dsCombustionDB)
-        For Each EFRow As Combustion_Source_StrengthDataSet.Emission_Factors1Row In dsCombustionDB.Emission_Factors1
-            ReturnList.Add(EFRow.EF_ID)
-        Next
-
-        daCombustionDB.TableMappings.Clear()
-        ' Fill adds to the rows already in a table. Without this clear, each search would also
-        ' return the IDs found by earlier searches.
-        dsCombustionDB.Emission_Factors1.Clear()
+        Try
+            daCombustionDB.Fill(dsCombustionDB)
+            For Each EFRow As Combustion_Source_StrengthDataSet.Emission_Factors1Row In dsCombustionDB.Emission_Factors1
+                ReturnList.Add(EFRow.EF_ID)
+            Next
+        Finally
+            daCombustionDB.TableMappings.Clear()
+            ' Fill adds to the rows already in a table. Without this clear, each search would also
+            ' return the IDs found by earlier searches.
+            dsCombustionDB.Emission_Factors1.Clear()
+        End Try
 
         Return ReturnList
 
