@@ -354,14 +354,16 @@ Public Class IaqDB
         comSelectCommand.CommandText = IAQSelect & WhereClause
         daIaqDB.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Contaminant1", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Contam_ID", "Contam_ID")})})
 
-        resulttest = daIaqDB.Fill(EPA_Sources_of_Indoor_Air_EmissionsDataSetDB)
+        Try
+            resulttest = daIaqDB.Fill(EPA_Sources_of_Indoor_Air_EmissionsDataSetDB)
 
-        For Each Contam1Stuff In EPA_Sources_of_Indoor_Air_EmissionsDataSetDB.Contaminant1
-            ResultDictionary.Add(Contam1Stuff.Contam_ID)
-        Next
-
-        daIaqDB.TableMappings.Clear()
-        EPA_Sources_of_Indoor_Air_EmissionsDataSetDB.Contaminant1.Clear()
+            For Each Contam1Stuff In EPA_Sources_of_Indoor_Air_EmissionsDataSetDB.Contaminant1
+                ResultDictionary.Add(Contam1Stuff.Contam_ID)
+            Next
+        Finally
+            daIaqDB.TableMappings.Clear()
+            EPA_Sources_of_Indoor_Air_EmissionsDataSetDB.Contaminant1.Clear()
+        End Try
 
 
         Return ResultDictionary
