@@ -254,15 +254,17 @@ Public Class PartDepDB
 
         Me.daPdDB.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Deposition Parameter1", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("DepositionParameterID", "DepositionParameterID")})})
 
-        Me.daPdDB.Fill(Me.dsPdDB)
+        Try
+            Me.daPdDB.Fill(Me.dsPdDB)
 
-        For Each rowDepoPer In Me.dsPdDB.Deposition_Parameter1
-            ResultList.Add(rowDepoPer.DepositionParameterID)
-        Next
+            For Each rowDepoPer In Me.dsPdDB.Deposition_Parameter1
+                ResultList.Add(rowDepoPer.DepositionParameterID)
+            Next
+        Finally
+            Me.daPdDB.TableMappings.Clear()
 
-        Me.daPdDB.TableMappings.Clear()
-
-        Me.dsPdDB.Deposition_Parameter1.Clear()
+            Me.dsPdDB.Deposition_Parameter1.Clear()
+        End Try
 
         Return ResultList
     End Function
@@ -323,7 +325,7 @@ Public Class PartDepDB
     Public Function GetTestCondsForTestFac(ByVal ID As String) As Particle_DepositionDataSet.Test_ConditionsRow()
         Dim rowTestConds() As Particle_DepositionDataSet.Test_ConditionsRow
 
-        rowTestConds = dsPdDB.Test_Conditions.Select("TestFacilityID = '" & ID & "'")
+        rowTestConds = dsPdDB.Test_Conditions.Select("TestFacilityID = '" & Replace(ID, "'", "''") & "'")
 
         Return rowTestConds
     End Function
@@ -339,7 +341,7 @@ Public Class PartDepDB
     Public Function GetPartDepsForTestCond(ByVal ID As String) As Particle_DepositionDataSet.Deposition_ParameterRow()
         Dim rowsPartDep() As Particle_DepositionDataSet.Deposition_ParameterRow
 
-        rowsPartDep = dsPdDB.Deposition_Parameter.Select("TestCondID = '" & ID & "'")
+        rowsPartDep = dsPdDB.Deposition_Parameter.Select("TestCondID = '" & Replace(ID, "'", "''") & "'")
 
         Return rowsPartDep
     End Function

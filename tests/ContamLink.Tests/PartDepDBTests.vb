@@ -15,6 +15,9 @@ INSERT INTO [Deposition Parameter] (DepositionParameterID, TestCondID, ParticleI
         Dim db As New PartDepDB(Create("PartDep", Rows))
         Dim top = db.GetTestFacs.Select(Function(f) New PartDepTestFacViewModel(f.TestFacilityID, f.TestFacilityID, db, False))
         Assert.Equal("Chamber A[A-1[PSL 0.5 PSL 2.5]] House B[B-1[PSL 0.5]]", Tree(top))
+        Dim quoted As New PartDepDB(Create("PartDep", Rows & "UPDATE [Test Facility] SET TestFacilityID = 'Lai''s room' WHERE TestFacilityID = 'House B'; UPDATE [Test Conditions] SET TestFacilityID = 'Lai''s room', TestCondID = 'B''1' WHERE TestCondID = 'B-1'; UPDATE [Deposition Parameter] SET TestCondID = 'B''1' WHERE TestCondID = 'B-1';"))
+        top = quoted.GetTestFacs.Select(Function(f) New PartDepTestFacViewModel(f.TestFacilityID, f.TestFacilityID, quoted, False))
+        Assert.Equal("Chamber A[A-1[PSL 0.5 PSL 2.5]] Lai's room[B'1[PSL 0.5]]", Tree(top))
     End Sub
 
     <Fact>
