@@ -52,8 +52,8 @@ Public Class SearchWindowViewModel
         Set(value As SearchParameter)
             Selected_Parameter = value
             OnPropertyChanged("SelectedParameter")
-            ' The value must not be Nothing, because SelectedParameterChanged reads its type.
-            SelectedParameterChanged()
+            ' SelectedParameterChanged reads the type, so it runs only when a value is given.
+            If value IsNot Nothing Then SelectedParameterChanged()
         End Set
     End Property
 
