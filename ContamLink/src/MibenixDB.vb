@@ -542,20 +542,22 @@ Public Class MibenixDB
                    {New System.Data.Common.DataTableMapping("Table", "Contaminant1", New System.Data.Common.DataColumnMapping() _
                    {New System.Data.Common.DataColumnMapping("Contam_ID", "Contam_ID")})})
 
-        'fill search results
-        daMibenixDB.Fill(MIBENIX_Material_Emission_DatabaseDataSetDB)
+        Try
+            'fill search results
+            daMibenixDB.Fill(MIBENIX_Material_Emission_DatabaseDataSetDB)
 
-        Dim _Contaminant1Row As MIBENIX_Material_Emission_DatabaseDataSet.Contaminant1Row
+            Dim _Contaminant1Row As MIBENIX_Material_Emission_DatabaseDataSet.Contaminant1Row
 
-        For Each _Contaminant1Row In MIBENIX_Material_Emission_DatabaseDataSetDB.Contaminant1
-            varReturn.Add(_Contaminant1Row.Contam_ID)
-        Next
+            For Each _Contaminant1Row In MIBENIX_Material_Emission_DatabaseDataSetDB.Contaminant1
+                varReturn.Add(_Contaminant1Row.Contam_ID)
+            Next
+        Finally
+            'clear the table mappings
+            daMibenixDB.TableMappings.Clear()
 
-        'clear the table mappings
-        daMibenixDB.TableMappings.Clear()
-
-        'clear the temp table
-        MIBENIX_Material_Emission_DatabaseDataSetDB.Contaminant1.Clear()
+            'clear the temp table
+            MIBENIX_Material_Emission_DatabaseDataSetDB.Contaminant1.Clear()
+        End Try
 
         Return varReturn
 
