@@ -595,15 +595,18 @@ Public Class PartCoefDB
 
         ' Fill appends to rows already in the table, which is why the scratch table is cleared
         ' once the IDs have been copied out.
-        daPCDB.Fill(dsPCDB)
+        Try
+            daPCDB.Fill(dsPCDB)
 
-        For Each result As Partition_CoefficientsDataSet.Partition_Coefficient1Row In dsPCDB.Partition_Coefficient1
-            PartCoefs.Add(result.Partition_Coefficient_ID)
-        Next
-        daPCDB.TableMappings.Clear()
-        ' Partition Coefficient1 is a scratch table shared with ContamsinMaterial. Clearing it
-        ' here keeps each search's results from mixing with the previous call's rows.
-        dsPCDB.Partition_Coefficient1.Clear()
+            For Each result As Partition_CoefficientsDataSet.Partition_Coefficient1Row In dsPCDB.Partition_Coefficient1
+                PartCoefs.Add(result.Partition_Coefficient_ID)
+            Next
+        Finally
+            daPCDB.TableMappings.Clear()
+            ' Partition Coefficient1 is a scratch table shared with ContamsinMaterial. Clearing it
+            ' here keeps each search's results from mixing with the previous call's rows.
+            dsPCDB.Partition_Coefficient1.Clear()
+        End Try
         Return PartCoefs
 
     End Function
