@@ -345,7 +345,6 @@ Public Class IaqDB
     Friend Function SearchIaqDB(WhereClause As String) As List(Of Integer)
         Dim Contam1Stuff As EPA_Sources_of_Indoor_Air_EmissionsDataSet.Contaminant1Row
         Dim ResultDictionary As New List(Of Integer)
-        Dim resulttest As Boolean
 
         If Not bolIsInitialized Then
             Return Nothing
@@ -355,7 +354,7 @@ Public Class IaqDB
         daIaqDB.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Contaminant1", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Contam_ID", "Contam_ID")})})
 
         Try
-            resulttest = daIaqDB.Fill(EPA_Sources_of_Indoor_Air_EmissionsDataSetDB)
+            daIaqDB.Fill(EPA_Sources_of_Indoor_Air_EmissionsDataSetDB)
 
             For Each Contam1Stuff In EPA_Sources_of_Indoor_Air_EmissionsDataSetDB.Contaminant1
                 ResultDictionary.Add(Contam1Stuff.Contam_ID)
@@ -372,7 +371,6 @@ Public Class IaqDB
     Friend Function ContamsInTest(intID As Integer) As List(Of ContamResult)
         Dim Contam1Stuff As EPA_Sources_of_Indoor_Air_EmissionsDataSet.Contaminant1Row
         Dim ResultList As List(Of ContamResult)
-        Dim resulttest As Boolean
         Dim ContamSelect As String = "SELECT     Contaminant.Contam_ID, Property.ContamName" & _
         " FROM        ((Contaminant INNER JOIN Property ON Contaminant.Property_ID = Property.Property_ID) INNER JOIN ETest ON Contaminant.ETest_ID = ETest.ETest_ID)" & _
         " WHERE ETest.ETest_ID = "
@@ -386,7 +384,7 @@ Public Class IaqDB
         comSelectCommand.CommandText = ContamSelect & intID.ToString()
         daIaqDB.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Contaminant1", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Contam_ID", "Contam_ID"), New System.Data.Common.DataColumnMapping("ContamName", "ContamName")})})
 
-        resulttest = daIaqDB.Fill(EPA_Sources_of_Indoor_Air_EmissionsDataSetDB)
+        daIaqDB.Fill(EPA_Sources_of_Indoor_Air_EmissionsDataSetDB)
 
         For Each Contam1Stuff In EPA_Sources_of_Indoor_Air_EmissionsDataSetDB.Contaminant1
             ResultList.Add(New ContamResult(Contam1Stuff.ContamName, Contam1Stuff.Contam_ID.ToString))
