@@ -524,7 +524,6 @@ namespace ContamBase
             int i;
             int ci;
             int cn;
-            int month = 0;
             int day = 0;
             string monthname = "";
             string[] months ={ "Jan", "Feb", "Mar", "Apr", "May", "Jun", "Jul", "Aug", "Sep", "Oct", "Nov", "Dec" };

@@ -32,7 +32,7 @@ namespace ContamBase.nsDate
         /// </summary>
         public static Int16 StringDateXToIntDateX(string Date)
         {
-            Int16 i, n, monthday;
+            Int16 i;
             Int16 month = 0;
             Int16 day = 0;
             Int16[] ndays = { 31, 28, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31 };
