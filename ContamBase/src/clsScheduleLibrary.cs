@@ -10,6 +10,12 @@ namespace ContamBase
 		
 		private SortedElementList<ElementName, WeekSchedule> weekScheduleList;
 		
+		/// <summary>
+		/// The day schedules in the order of the file last read, which the week schedules' day
+		/// numbers refer to.
+		/// </summary>
+		private System.Collections.Generic.List<IDaySchedule> daySchedulesInFileOrder = new System.Collections.Generic.List<IDaySchedule>();
+		
 		public SortedElementList<ElementName, IDaySchedule> DayScheduleList
 		{
 			get
@@ -41,6 +47,7 @@ namespace ContamBase
 		{
 			int ndsch = FileReader.ReadInteger(clsBribemexReader.ReadTypes.firstwordnextline, "number of day schedules", "day schedule data");
 			DayScheduleList.Clear();
+			daySchedulesInFileOrder.Clear();
 			for (int i = 1; i <= ndsch; i++)
 			{
 				int j = FileReader.ReadInteger(clsBribemexReader.ReadTypes.firstwordnextline, "number", "day schedule data");
@@ -70,6 +77,7 @@ namespace ContamBase
 					ds.ScheduleDataPoints.Add(sdp.Time, sdp);
 				}
 				DayScheduleList.Add(ds.NameElement, ds);
+				daySchedulesInFileOrder.Add(ds);
 			}
 			
 			// this is the section end indicator.
@@ -107,14 +115,14 @@ namespace ContamBase
 				{
 					int d = FileReader.ReadInteger(clsBribemexReader.ReadTypes.nextword, "day schedule number", "week schedule data");
 					// An out-of-range number is reported and that slot is left unset.
-					if (d < 1 || d > DayScheduleList.Count)
+					if (d < 1 || d > daySchedulesInFileOrder.Count)
 					{
 						clsProject.MessagePasser.RaiseError(2, "Bad day-schedule: " + d.ToString());
 					}
 					else
 					{
-						// File numbers are 1-based positions in the sorted day list, hence d - 1.
-						ws.SetDaySchedule(j, (DaySchedule)DayScheduleList.Values[d - 1]);
+						// File numbers are 1-based positions in the file's day list, hence d - 1.
+						ws.SetDaySchedule(j, (DaySchedule)daySchedulesInFileOrder[d - 1]);
 					}
 				}
 				WeekScheduleList.Add(ws.NameElement, ws);

@@ -31,6 +31,8 @@ public class ScheduleTests
         WeekSchedule week = library.GetWeekScheduleByName("week");
         Assert.Equal("work", week.GetDaySchedule(0).Name);
         Assert.Equal("home", week.GetDaySchedule(1).Name);
+        var unsorted = Read(Days.Replace("home", "x").Replace("work", "home").Replace("x", "work"), Weeks);
+        Assert.Equal("home", unsorted.GetWeekScheduleByName("week").GetDaySchedule(0).Name);
 
         string days = TestFiles.Written(library.dschd_save);
         string weeks = TestFiles.Written(library.wschd_save);
