@@ -716,7 +716,7 @@ namespace ContamBase
         {
             float mass;
 
-            int node_num = GetNodeNumber(icon_number, nt);
+            int node_num = GetNodeNumber(icon_number, nt, true);
             if (SimReader == null)
                 throw new Exception("Sim File is not open.");
 
@@ -1457,13 +1457,14 @@ namespace ContamBase
             return false;
         }
 
-        private int GetNodeNumber(int iconNumber, nodeType ntype)
+        private int GetNodeNumber(int iconNumber, nodeType ntype, bool massNode = false)
         {
 
             // Returns a 1-based record position, matching the offset layout, or -1: the ambient node,
-            // first in the tables, has no record, so node i has record i. The flow-node table is
-            // preferred, and the mass table is used only when zone flow data is absent.
-            if (ZoneFlowDataAvailable)
+            // first in the tables, has no record, so node i has record i. Mass-node records are
+            // looked up in the mass table; otherwise the flow-node table is preferred, and the mass
+            // table is used only when zone flow data is absent.
+            if (ZoneFlowDataAvailable && !massNode)
             {
                 for (int i = 0; i < FlowNodes.Count; i++)
                 {
@@ -1483,11 +1484,11 @@ namespace ContamBase
         }
 
         /// <summary>
-        /// Also returns 1-based or -1, and needs zone flow data present.
+        /// Also returns 1-based or -1, and needs path data present.
         /// </summary>
         private int GetLinkNumber(int iconNumber, linkType type)
         {
-            if (!ZoneFlowDataAvailable) return -1;
+            if (!LinkDataAvailable) return -1;
             for (int i = 0; i < Links.Count; i++)
             {
                 LinkNode node = Links[i];

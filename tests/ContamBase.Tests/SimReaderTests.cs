@@ -30,35 +30,38 @@ public class SimReaderTests
     /// <summary>The record of a day's step, placed as the reader finds it.</summary>
     static int Record(int day, int step) => day == 40 ? step : 25 + step;
 
-    static string SimFile()
+    /// <summary>A file with or without zone flow data, and with the mass-node table given.</summary>
+    static string SimFile(int zoneFlow = 1, int[] massNodes = null)
     {
         var file = TestFiles.Temp(".sim");
         using (var w = new BinaryWriter(File.Create(file)))
         {
-            foreach (int v in new[] { 24, 2, 2, 2, 1, 1, 3600, 40, 3600, 41, 7200, 1, 1, 1, 4, 4, 3,
-                0, 0, 0, 1, 0, 1, 2, 1, 0, 0, 0, 1, 0, 1, 2, 1, 0, 0, 1, 1, 2, 1 })
+            var header = new[] { 24, 2, 2, 2, 1, 1, 3600, 40, 3600, 41, 7200, 1, zoneFlow, 1, 4, 4, 3,
+                0, 0, 0, 1, 0, 1, 2, 1, 0, 0, 0, 1, 0, 1, 2, 1, 0, 0, 1, 1, 2, 1 };
+            massNodes?.CopyTo(header, 25);
+            foreach (int v in header)
                 w.Write(v);
             long start = w.BaseStream.Position;
             foreach (var (day, steps) in new[] { (40, 24), (41, 3) })
                 for (int step = 0; step < steps; step++)
                 {
                     int b = day * 100 + step;
-                    w.BaseStream.Position = start + Record(day, step) * RecordSize;
+                    w.BaseStream.Position = start + Record(day, step) * (RecordSize - (1 - zoneFlow) * 48);
                     w.Write((short)day); w.Write((short)1); w.Write(step * 3600);
                     w.Write((float)b); w.Write(b + 0.5f); w.Write(2f); w.Write(90f);
                     w.Write(b * 10 + 1f); w.Write(b * 10 + 2f);
                     for (int j = 1; j <= 3; j++) { w.Write(j); w.Write(b * 10 + j + 0f); w.Write(b * 10 + j + 0.25f); w.Write(-(b * 10 + j + 0f)); }
-                    for (int n = 1; n <= 3; n++) { w.Write(n); w.Write(b * 10 + n + 0f); w.Write(b * 10 + n + 0.5f); w.Write(n + 0f); }
+                    for (int n = 1; n <= 3 * zoneFlow; n++) { w.Write(n); w.Write(b * 10 + n + 0f); w.Write(b * 10 + n + 0.5f); w.Write(n + 0f); }
                     for (int n = 1; n <= 3; n++) { w.Write(n); w.Write(b * 100 + n * 10 + 0f); w.Write(b * 100 + n * 10 + 1f); }
                 }
         }
         return file;
     }
 
-    static clsSimReader Open(clsProject prj)
+    static clsSimReader Open(clsProject prj, string file = null)
     {
         var reader = new clsSimReader();
-        Assert.True(reader.SimOpen(SimFile(), prj));
+        Assert.True(reader.SimOpen(file ?? SimFile(), prj));
         return reader;
     }
 
@@ -131,6 +134,11 @@ public class SimReaderTests
         { dtype = clsSimReader.DataNeeded.dataType.zoneconcentration, iconNumber = 1, ContamNumber = 1, startDate = 41, endDate = 41, endTime = 7200 }).valueData);
         Assert.Equal(41, reader.DateIndex);
         Assert.Equal(1, reader.TimeIndex);
+
+        Assert.Equal(new[] { 410031f, 410131f, 410231f }, Open(Project(), SimFile(massNodes: new[] { 0, 0, 1, 0, 0, 2, 1, 1 })).GetItemDataOverTime(new clsSimReader.DataNeeded
+        { dtype = clsSimReader.DataNeeded.dataType.zoneconcentration, iconNumber = 1, ContamNumber = 1, startDate = 41, endDate = 41, endTime = 7200 }).valueData);
+        Assert.Equal(new[] { 41001.25f, 41011.25f, 41021.25f }, Open(Project(), SimFile(zoneFlow: 0)).GetItemDataOverTime(new clsSimReader.DataNeeded
+        { dtype = clsSimReader.DataNeeded.dataType.pathprimaryflow, iconNumber = 1, startDate = 41, endDate = 41, endTime = 7200 }).valueData);
     }
 
     [Fact]
