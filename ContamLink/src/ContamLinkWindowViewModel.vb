@@ -1310,7 +1310,8 @@ Public Class ContamLinkWindowViewModel
                 End Select
                 myDetailList.Add(New KeyValuePair(Of String, String)("Cutoff Concentration Source Properties", Nothing))
                 myDetailList.Add(New KeyValuePair(Of String, String)("Name", cutsrc.Name))
-                myDetailList.Add(New KeyValuePair(Of String, String)("Generation Rate", cutsrc.GenerationRate.ToIG6String & " " & mystrings.ConSS(cutsrc.u_g)))
+                nsUnits.ConSSConverter.SpeciesForConversion = cutsrc.Species
+                myDetailList.Add(New KeyValuePair(Of String, String)("Generation Rate", nsUnits.ConSSConverter.UnitConvert(cutsrc.GenerationRate, cutsrc.u_g, nsUnits.UnitDirection.SItoIP).ToIG6String & " " & mystrings.ConSS(cutsrc.u_g)))
                 nsUnits.ConcentrationConverter.SpeciesForConversion = cutsrc.Species
                 myDetailList.Add(New KeyValuePair(Of String, String)("Cutoff Concentration", nsUnits.ConcentrationConverter.UnitConvert(cutsrc.CutoffConcentration, cutsrc.u_c, nsUnits.UnitDirection.SItoIP).ToIG6String & " " & concstring))
                 myDetailList.Add(New KeyValuePair(Of String, String)("Species", cutsrc.Species.Name))
