@@ -102,8 +102,8 @@ namespace ContamBase
         public Int32 rsttime;     /* Restart time                 112*/
         public Int16 list;        /* List file switch             113*/
         // list of file save switches
-        public Int32[] save;
         [MarshalAs(UnmanagedType.ByValArray, SizeConst = 25)]
+        public Int32[] save;
 
         public Int16 nrvals;
         /// <summary>
