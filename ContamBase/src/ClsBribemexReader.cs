@@ -87,6 +87,7 @@ namespace ContamBase
             set
             {
                 this.cSrRead.BaseStream.Position = value;
+                this.cSrRead.DiscardBufferedData();
             }
         }
 
