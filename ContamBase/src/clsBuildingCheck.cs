@@ -424,7 +424,7 @@ namespace ContamBase
             bool CT_chg = true;
 
             /* build the initial array of controls */
-            foreach (baseControl p in prj.CtrlList)
+            foreach (baseControl p in se != null ? se.pnl : prj.CtrlList)
             {
                 // The super element's output pin is always placed first, before any input test, so
                 // the subnodes that read it can be sequenced.
@@ -856,11 +856,11 @@ namespace ContamBase
                                 if (p.control_type == baseControl.controlType.CT_SUP)
                                 {
                                     ct_sup sup = (ct_sup)p;
-                                    // The loop runs over the super element's count but indexes the
-                                    // node's own list from 0.
+                                    // The loop runs over the super element's count and indexes the
+                                    // node's own list, which is numbered from 1.
                                     for (int k = 1; k <= sup.sctrle.pnl.Count; k++)
                                     {
-                                        baseControl phnt = sup.pnl[k - 1];
+                                        baseControl phnt = sup.pnl[k];
                                         if (phnt.control_type == baseControl.controlType.CT_SPH)
                                         {
                                             if (phnt.cInputNode1 == null)
@@ -955,11 +955,11 @@ namespace ContamBase
                                     // Add to junction list.
                                     icn.number = pnl_jct.Add(j2);
                                     // Junction symbols numbered below termdn1 force a plain
-                                    // junction. Terminal symbols turn the element into a terminal
-                                    // unless it is already stored as a plain junction.
+                                    // junction. Terminal symbols turn an element stored as a plain
+                                    // junction into a terminal, and keep a terminal's wind type.
                                     if (type < (byte)SymbolNums.termdn1)
                                         j2.jtype = Junction.jct_type.junction;
-                                    else if (j2.jtype != Junction.jct_type.junction)
+                                    else if (j2.jtype == Junction.jct_type.junction)
                                         j2.jtype = Junction.jct_type.terminal;
 
                                     // A junction's attached duct (dd) is added along with it, so a
@@ -2003,8 +2003,8 @@ namespace ContamBase
                         er = true;
                         break;
                     case SymbolNums.AHS:
-                        // This index is used as is, without the -1 used for other AHS lookups.
-                        AHSystem ahs = prj.AhsList.Values[path];
+                        // AHS icon numbers are 1-based against the 0-based Values list.
+                        AHSystem ahs = prj.AhsList.Values[path - 1];
                         if (csn_p.src == prj.PathList[ahs.path_r])
                         {
                             break;
@@ -2212,40 +2212,40 @@ namespace ContamBase
                             z_warn_flag = true;
                             err = true;
                         }
-                        // The volume checks run only when sim_mf > 1 and sim_sts is nonzero, and
-                        // they add messages without setting err.
-                        if (prj.RunControlData.sim_mf > 1 && prj.RunControlData.sim_sts != 0)
+                    }
+                    // The volume checks of defined zones run only when sim_mf > 1 and sim_sts is
+                    // nonzero, and they add messages without setting err.
+                    else if (prj.RunControlData.sim_mf > 1 && prj.RunControlData.sim_sts != 0)
+                    {
+                        // Check for valid zone volume.
+                        if (prj.SketchArrays.Sketch[row, col] == (int)SymbolNums.ROOM &&
+                            prj.SketchArrays.Paths[row, col] > 0)
                         {
-                            // Check for valid zone volume.
-                            if (prj.SketchArrays.Sketch[row, col] == (int)SymbolNums.ROOM &&
-                                prj.SketchArrays.Paths[row, col] > 0)
+                            Zone zone = prj.ZoneList[prj.SketchArrays.Zones[row, col]];
+                            if (zone.Vol <= 0.0f)
                             {
-                                Zone zone = prj.ZoneList[prj.SketchArrays.Zones[row, col]];
-                                if (zone.Vol <= 0.0f)
-                                {
-                                    AddBldgCheckError(prj.SketchArrays.CurrentLevel, row, col,
-                                        "The zone named <" + zone.name + "> on level <"
-                                        + prj.SketchArrays.CurrentLevel.Name + "> has zero volume.");
-                                }
+                                AddBldgCheckError(prj.SketchArrays.CurrentLevel, row, col,
+                                    "The zone named <" + zone.name + "> on level <"
+                                    + prj.SketchArrays.CurrentLevel.Name + "> has zero volume.");
                             }
-                            // Check for the same with simple AHS.
-                            if (prj.SketchArrays.Sketch[row, col] == (int)SymbolNums.AHS &&
-                                prj.SketchArrays.Paths[row, col] > 0)
+                        }
+                        // Check for the same with simple AHS.
+                        if (prj.SketchArrays.Sketch[row, col] == (int)SymbolNums.AHS &&
+                            prj.SketchArrays.Paths[row, col] > 0)
+                        {
+                            // AHS icon numbers are 1-based against the 0-based Values list.
+                            AHSystem ahs = prj.AhsList.Values[prj.SketchArrays.Paths[row, col] - 1];
+                            Zone zone = prj.ZoneList[ahs.zone_r];
+                            if (zone.Vol <= 0.0f)
                             {
-                                // AHS icon numbers are 1-based against the 0-based Values list.
-                                AHSystem ahs = prj.AhsList.Values[prj.SketchArrays.Paths[row, col] - 1];
-                                Zone zone = prj.ZoneList[ahs.zone_r];
-                                if (zone.Vol <= 0.0f)
-                                {
-                                    AddBldgCheckError(prj.SketchArrays.CurrentLevel, row, col,
-                                        "The simple AHS named <" + ahs.Name + "> has a return zone with zero volume.");
-                                }
-                                zone = prj.ZoneList[ahs.zone_s];
-                                if (zone.Vol <= 0.0f)
-                                {
-                                    AddBldgCheckError(prj.SketchArrays.CurrentLevel, row, col,
-                                        "The simple AHS named <" + ahs.Name + "> has a supply zone with zero volume.");
-                                }
+                                AddBldgCheckError(prj.SketchArrays.CurrentLevel, row, col,
+                                    "The simple AHS named <" + ahs.Name + "> has a return zone with zero volume.");
+                            }
+                            zone = prj.ZoneList[ahs.zone_s];
+                            if (zone.Vol <= 0.0f)
+                            {
+                                AddBldgCheckError(prj.SketchArrays.CurrentLevel, row, col,
+                                    "The simple AHS named <" + ahs.Name + "> has a supply zone with zero volume.");
                             }
                         }
                     }
@@ -2581,7 +2581,7 @@ namespace ContamBase
 
             /* make sure that we can do a down join; either this level has one or
              * the level below has one. */
-            if (prj.SketchArrays.CurrentLevel.LevelBelow == null)
+            if (prj.SketchArrays.CurrentLevel.LevelBelow != null)
             {
                 test = prj.SketchArrays.SLDucts[row, col];
                 if (test == (int)SymbolNums.g_2_e || test == (int)SymbolNums.g_2_w || test == (int)SymbolNums.termdn2)

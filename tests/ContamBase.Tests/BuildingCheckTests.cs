@@ -1,5 +1,8 @@
 using System;
+using System.Collections.Generic;
+using System.Reflection;
 using ContamBase;
+using ContamBase.nsControls;
 using ContamBase.nsElements.nsAirflowElements;
 using ContamBase.nsIcons;
 using Path = ContamBase.nsIcons.Path;
@@ -39,6 +42,18 @@ public class BuildingCheckTests
     }
 
     static bool Check(clsProject prj) => new clsBuildingCheck(prj).bldg_check(true);
+
+    /// <summary>Runs the check and returns the messages it placed on the drawing.</summary>
+    static List<string> Messages(clsProject prj)
+    {
+        var check = new clsBuildingCheck(prj);
+        check.bldg_check(true);
+        var list = (List<BuildingCheckError>)typeof(clsBuildingCheck).GetField("ErrList", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(check);
+        return list.ConvertAll(e => e.msg);
+    }
+
+    static void Draw(ILevel level, SymbolNums s, int row, int col, int number) =>
+        level.Icons.Add(new clsIcon { icon = (short)s, row = (short)row, col = (short)col, number = number });
 
     [Fact]
     public void PassesAProjectWhoseZonesReachAmbientAndLinksTheirPaths()
@@ -97,5 +112,69 @@ public class BuildingCheckTests
         prj.WTHfile = TestFiles.Temp(".wth", WeatherHeader.Replace("2.0", "1.0"));
         Assert.True(Check(prj));
         Assert.Equal("2 The weather file header is not valid.", errors[1]);
+    }
+
+    [Fact]
+    public void SequencesSuperElementsAndChecksSuperNodesAndSensors()
+    {
+        var errors = TestFiles.Errors();
+        var prj = Project(new pl_orfc(false));
+        var se = new ctrlse { CF_DEF = true, pld = new Level() };
+        se.pnl.Add(new ct_sns());
+        Draw(se.pld, SymbolNums.SUB1_O, 1, 1, 1);
+        prj.SctrleList.Add(se);
+        Assert.False(Check(prj));
+        Assert.Empty(errors);
+
+        prj = Project(new pl_orfc(false));
+        var sup = new ct_sup { sctrle = se };
+        sup.pnl.Add(new baseControl(baseControl.controlType.CT_SPH));
+        prj.CtrlList.Add(sup);
+        Draw(prj.levels.Bottom, SymbolNums.SUPER_N, 3, 4, 1);
+        Assert.Equal(new[] { "A super node has undefined phantom sub-nodes." }, Messages(prj));
+
+        prj = Project(new pl_orfc(false));
+        prj.ZoneList.Add(new Zone());
+        prj.ZoneList.Add(new Zone());
+        for (int n = 3; n <= 5; n++) prj.PathList.Add(new Path { AHS_P = true });
+        var ahs = new AHSystem { Name = "System", zone_r = 3, zone_s = 4, path_r = 3, path_s = 4, path_x = 5 };
+        prj.AhsList.Add(ahs.NameElement, ahs);
+        prj.CtrlList.Add(new ct_sns { src = prj.PathList[3] });
+        Draw(prj.levels.Bottom, SymbolNums.AHS, 2, 7, 1);
+        Draw(prj.levels.Bottom, SymbolNums.SENSE_OBSD1, 2, 8, 1);
+        Assert.False(Check(prj));
+        Assert.Empty(errors);
+    }
+
+    [Fact]
+    public void JoinsTerminalsToTheLevelBelowAndTypesThemByTheirSymbol()
+    {
+        var errors = TestFiles.Errors();
+        var prj = Project(new pl_orfc(false));
+        var upper = new Level { Name = "Upper" };
+        prj.levels.AddToTopOfBuilding(upper);
+        Junction below = new Junction(), above = new Junction { jtype = Junction.jct_type.terminal };
+        prj.JctList.Add(below);
+        prj.JctList.Add(above);
+        Draw(prj.levels.Bottom, SymbolNums.termdn2, 3, 4, 1);
+        Draw(upper, SymbolNums.termup, 3, 4, 2);
+
+        Assert.False(Check(prj));
+
+        Assert.Empty(errors);
+        Assert.Equal(Junction.jct_type.terminal, below.jtype);
+        Assert.Equal(Junction.jct_type.terminalwithwind, above.jtype);
+    }
+
+    [Fact]
+    public void ReportsAZoneWithZeroVolumeWhenSimulatingContaminants()
+    {
+        var prj = Project(new pl_orfc(false));
+        prj.RunControlData.sim_mf = 2;
+        prj.RunControlData.sim_sts = 1;
+        prj.ZoneList[1].name = "Office";
+        prj.ZoneList[2].Vol = 30;
+
+        Assert.Equal(new[] { "The zone named <Office> on level <Ground> has zero volume." }, Messages(prj));
     }
 }
