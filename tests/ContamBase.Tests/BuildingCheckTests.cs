@@ -23,8 +23,7 @@ public class BuildingCheckTests
         var level = new Level { Name = "Ground" };
         prj.levels.AddToTopOfBuilding(level);
         prj.SketchArrays = new clsSketchArrays(prj, prj.Height, prj.Width, false);
-        void Icon(SymbolNums s, int row, int col, int number = 0) =>
-            level.Icons.Add(new clsIcon { icon = (short)s, row = (short)row, col = (short)col, number = number });
+        void Icon(SymbolNums s, int row, int col, int number = 0) => Draw(level, s, row, col, number);
         foreach (int row in new[] { 1, 5 })
             for (int col = 1; col <= 10; col++)
                 Icon(col == 1 || col == 6 || col == 10 ? SymbolNums.WALL_CORNER : SymbolNums.WALL_NS, row, col);
